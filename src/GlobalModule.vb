@@ -1,0 +1,88 @@
+Option Explicit On 
+Imports System
+Imports Microsoft.Win32.Registry
+Imports System.Security.Cryptography
+Module GlobalModule
+
+    Public gstrServerIp As String = ""
+    Public gstrServerPort As String = ""
+
+    Public gstrSelvaLiaUserName As String = ""
+    Public gstrSelvaLiaUserPasswd As String = ""
+    Public gboolMDIForm As Boolean = False
+    Public gboolSendSMS As Boolean = False
+    Public gboolArabicSMS As Boolean = False
+    Public gboolschedulerSMS As Boolean = False
+
+#Region "Functions"
+
+    ''' <summary>
+    ''' Entries are compared as exact strings, so " 5" and "5" do not match. A single entry returns
+    ''' False, and so does a list with no repeats.
+    ''' </summary>
+    Public Function IsDuplicateMNOs(ByVal strMNOs As String) As Boolean
+
+
+        Dim l_i_MNOs As Long
+        Dim l_j_MNOs As Long
+
+        Dim strArMNOs() As String
+        strArMNOs = Split(strMNOs, ",")
+        If UBound(strArMNOs) < 1 Then
+            IsDuplicateMNOs = False
+            Exit Function
+        End If
+        For l_i_MNOs = 0 To UBound(strArMNOs)
+            For l_j_MNOs = l_i_MNOs + 1 To UBound(strArMNOs)
+                If strArMNOs(l_i_MNOs) = strArMNOs(l_j_MNOs) Then
+                    IsDuplicateMNOs = True
+                    Exit Function
+                End If
+            Next l_j_MNOs
+        Next l_i_MNOs
+    End Function
+
+    ''' <summary>
+    ''' Returns 2 for a non-numeric entry, 1 for an entry shorter than 10 characters and 0
+    ''' otherwise; each entry overwrites the code left by the one before it.
+    ''' </summary>
+    Public Function MNOSLENGTH(ByVal strMNOs As String) As Integer
+        Dim RetVal As String = ""
+        Dim l_i_MNOs As Long
+        Dim strArMNOs() As String
+        strArMNOs = Split(strMNOs, ",")
+        If UBound(strArMNOs) < 0 Then
+            MNOSLENGTH = 0
+            Exit Function
+        End If
+        For l_i_MNOs = 0 To UBound(strArMNOs)
+            If Not IsNumeric(strArMNOs(l_i_MNOs)) Then
+                RetVal = 2
+            ElseIf Trim(strArMNOs(l_i_MNOs).Length) < 10 Then
+                RetVal = 1
+            Else
+                RetVal = 0
+            End If
+        Next
+        Return CInt(RetVal)
+    End Function
+    ''' <summary>
+    ''' The address is fixed here and not read from settings; the port is the number 80, stored in
+    ''' the string field as "80".
+    ''' </summary>
+    Public Sub getserveripport()
+        gstrServerIp = "http://www.selvalia.com"
+        gstrServerPort = 80
+    End Sub
+    ''' <summary>
+    ''' This only sets the module fields; nothing here saves the credentials.
+    ''' </summary>
+    Public Sub SetUserNamePassword(ByVal UserName As String, ByVal Password As String)
+
+        gstrSelvaLiaUserName = UserName
+        gstrSelvaLiaUserPasswd = Password
+
+    End Sub
+#End Region
+
+End Module
