@@ -39,12 +39,12 @@ Public Class ComposeArabicSMS
             If inum <> 0 Then
                 txtSndNum.Focus()
                 If inum = 1 Then
-                    frmRankSMSAlert.rchAlert.Text = "Mobile Number Should Not be less than 10 digits"
+                    frmValreRiaAlert.rchAlert.Text = "Mobile Number Should Not be less than 10 digits"
                 ElseIf inum = 2 Then
-                    frmRankSMSAlert.rchAlert.Text = "Enter Valid Numeric Mobile Number"
+                    frmValreRiaAlert.rchAlert.Text = "Enter Valid Numeric Mobile Number"
                 End If
-                frmRankSMSAlert.ShowDialog()
-                frmRankSMSAlert.Close()
+                frmValreRiaAlert.ShowDialog()
+                frmValreRiaAlert.Close()
                 Exit Sub
             End If
 
@@ -67,14 +67,14 @@ Public Class ComposeArabicSMS
             ' At four hex digits per character, 280 is 70 characters and 755 allows up to 188 (188
             ' gives 752, 189 gives 756).
             If Len(strInput) > 280 And Len(strInput) <= 755 Then
-                frmRankSMSAlert.rchAlert.Text = "SMS Message Contains More Than 70 Characters , You want to send Long SMS"
-                frmRankSMSAlert.btnCancel.Visible = True
-                frmRankSMSAlert.btnCancel.Text = "No"
-                frmRankSMSAlert.btnOk.Text = "Yes"
-                frmRankSMSAlert.btnOk.DialogResult = Windows.Forms.DialogResult.Yes
-                frmRankSMSAlert.btnCancel.DialogResult = Windows.Forms.DialogResult.No
+                frmValreRiaAlert.rchAlert.Text = "SMS Message Contains More Than 70 Characters , You want to send Long SMS"
+                frmValreRiaAlert.btnCancel.Visible = True
+                frmValreRiaAlert.btnCancel.Text = "No"
+                frmValreRiaAlert.btnOk.Text = "Yes"
+                frmValreRiaAlert.btnOk.DialogResult = Windows.Forms.DialogResult.Yes
+                frmValreRiaAlert.btnCancel.DialogResult = Windows.Forms.DialogResult.No
                 ' Only an explicit No aborts; Yes goes on to send the long message.
-                If frmRankSMSAlert.ShowDialog = Windows.Forms.DialogResult.No Then
+                If frmValreRiaAlert.ShowDialog = Windows.Forms.DialogResult.No Then
                     Exit Sub
                 End If
             ElseIf Len(strInput) > 755 Then
@@ -195,10 +195,11 @@ Label:
     End Sub
 
     Private Sub PBPhoneBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBPhoneBook.Click
-        ' Set before the phone book opens and reset again on the next load.
+        ' Set only while the phone book is open, so that it fills this form and no other.
         gboolArabicSMS = True
         Frmtreeview.ShowDialog()
         Frmtreeview.Close()
+        gboolArabicSMS = False
     End Sub
 
     Private Sub btnMsgclear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMsgclear.Click
@@ -210,9 +211,9 @@ Label:
     ''' here.
     ''' </summary>
     Private Sub ShowMessage(ByVal str As String)
-        frmRankSMSAlert.rchAlert.Text = str
-        frmRankSMSAlert.btnCancel.Visible = False
-        frmRankSMSAlert.ShowDialog()
-        frmRankSMSAlert.Close()
+        frmValreRiaAlert.rchAlert.Text = str
+        frmValreRiaAlert.btnCancel.Visible = False
+        frmValreRiaAlert.ShowDialog()
+        frmValreRiaAlert.Close()
     End Sub
 End Class

@@ -34,6 +34,7 @@ Partial Class FrmSelvaLia
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ProxySetupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SenderNameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ChangePasswordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ViewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SentSMSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -164,7 +165,7 @@ Partial Class FrmSelvaLia
         '
         'SettingsToolStripMenuItem
         '
-        Me.SettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProxySetupToolStripMenuItem, Me.ChangePasswordToolStripMenuItem})
+        Me.SettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProxySetupToolStripMenuItem, Me.SenderNameToolStripMenuItem, Me.ChangePasswordToolStripMenuItem})
         Me.SettingsToolStripMenuItem.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SettingsToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
         Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
@@ -176,6 +177,12 @@ Partial Class FrmSelvaLia
         Me.ProxySetupToolStripMenuItem.Name = "ProxySetupToolStripMenuItem"
         Me.ProxySetupToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
         Me.ProxySetupToolStripMenuItem.Text = "Proxy Setup"
+        '
+        'SenderNameToolStripMenuItem
+        '
+        Me.SenderNameToolStripMenuItem.Name = "SenderNameToolStripMenuItem"
+        Me.SenderNameToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.SenderNameToolStripMenuItem.Text = "Sender Name"
         '
         'ChangePasswordToolStripMenuItem
         '
@@ -826,6 +833,7 @@ Partial Class FrmSelvaLia
     Friend WithEvents ContactsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ProxySetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SenderNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SentSMSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

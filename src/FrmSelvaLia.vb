@@ -101,7 +101,7 @@ Public Class FrmSelvaLia
         Application.Exit()
     End Sub
 
-    Private Sub SenderNameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SenderNameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SenderNameToolStripMenuItem.Click
         frmsenderid.ShowDialog()
         frmsenderid.Close()
     End Sub

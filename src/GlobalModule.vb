@@ -44,7 +44,7 @@ Module GlobalModule
 
     ''' <summary>
     ''' Returns 2 for a non-numeric entry, 1 for an entry shorter than 10 characters and 0
-    ''' otherwise; each entry overwrites the code left by the one before it.
+    ''' otherwise; the first such entry decides.
     ''' </summary>
     Public Function MNOSLENGTH(ByVal strMNOs As String) As Integer
         Dim RetVal As String = ""
@@ -63,6 +63,7 @@ Module GlobalModule
             Else
                 RetVal = 0
             End If
+            If RetVal <> 0 Then Exit For
         Next
         Return CInt(RetVal)
     End Function

@@ -63,6 +63,7 @@ Partial Class SpsSelvaLia
         Me.Version.Name = "Version"
         Me.Version.Size = New System.Drawing.Size(142, 17)
         Me.Version.TabIndex = 6
+        Me.Version.Text = "Version {0}.{1:00}"
         Me.Version.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'ApplicationTitle

@@ -47,7 +47,7 @@ Public Class frmChangePassword
 
             Select Case strResultData
                 ' These failure texts are shown to the user unchanged and end the attempt.
-                Case "Request Timed Out", "Page Cannot Be Found", "Error Connecting To Site"
+                Case "Request Timed Out", "Page Cannot Be Found", "Error connecting to Site"
                     ShowMessage(strResultData)
                     Exit Sub
                 Case Else

@@ -802,6 +802,13 @@ Public Class frmComposeExcel
         End Try
     End Sub
 
+    Private Sub frmComposeExcel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If (e.Button = MouseButtons.Left) Then
+            mouseOffset = New Point(-e.X, -e.Y)
+            IsMouseDown = True
+        End If
+    End Sub
+
     Private Sub frmComposeExcel_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         If IsMouseDown Then
             ' Set our location.

@@ -105,7 +105,7 @@ Public Class frmSendFromExcel
         End Try
     End Sub
     Private Sub ShowMessage(ByVal str As String)
-        With frmRankSMSAlert
+        With frmValreRiaAlert
             .rchAlert.Text = str
             .btnOk.Text = "Ok"
             .btnCancel.Visible = False

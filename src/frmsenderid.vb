@@ -48,10 +48,10 @@ Public Class frmsenderid
         mysettings = Nothing
     End Sub
     Private Sub ShowMessage(ByVal str As String)
-        frmRankSMSAlert.rchAlert.Text = str
-        frmRankSMSAlert.btnCancel.Visible = False
+        frmValreRiaAlert.rchAlert.Text = str
+        frmValreRiaAlert.btnCancel.Visible = False
         ' ShowDialog blocks, so Close runs only after the user dismisses the alert.
-        frmRankSMSAlert.ShowDialog()
-        frmRankSMSAlert.Close()
+        frmValreRiaAlert.ShowDialog()
+        frmValreRiaAlert.Close()
     End Sub
 End Class

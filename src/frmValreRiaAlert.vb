@@ -1,0 +1,3 @@
+Public Class frmValreRiaAlert
+
+End Class
