@@ -13,6 +13,7 @@ Friend Module Ui
     Private failure As Exception
     Private waitingSince As Date = Date.MaxValue
     Private gateway As SmsGateway.Gateway
+    Private busy As Boolean
 
     ''' <summary>The default form instances of the program, as its own code reaches them.</summary>
     Public Function App() As Global.SelvaLia.My.MyProject.MyForms
@@ -50,6 +51,7 @@ Friend Module Ui
         steps.Clear()
         Alerts.Clear()
         failure = Nothing
+        busy = False
         If uiThread Is Nothing Then
             uiThread = New Thread(AddressOf UiLoop)
             uiThread.IsBackground = True
@@ -59,6 +61,10 @@ Friend Module Ui
         Dim done As New ManualResetEvent(False)
         work.Add(Sub()
                      Try
+                         For i As Integer = 1 To 10
+                             Application.DoEvents()
+                             Thread.Sleep(10)
+                         Next
                          body()
                      Catch ex As Exception
                          If failure Is Nothing Then failure = ex
@@ -111,6 +117,7 @@ Friend Module Ui
     End Sub
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
+        If busy Then Return
         Dim top As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
         If top Is Nothing Then
             waitingSince = Date.MaxValue
@@ -119,18 +126,24 @@ Friend Module Ui
         If steps.Count > 0 AndAlso steps.Peek.Key.IsInstanceOfType(top) Then
             waitingSince = Date.MaxValue
             Dim s As KeyValuePair(Of Type, Action(Of Form)) = steps.Dequeue
-            Try
-                s.Value.Invoke(top)
-            Catch ex As Exception
-                If failure Is Nothing Then failure = ex
-                top.Close()
-            End Try
+            ' Mono does not fire a timer again while its Tick runs, so the step runs from the
+            ' screen's own message loop, where the dialogs it opens are answered in turn.
+            busy = True
+            top.BeginInvoke(New MethodInvoker(Sub()
+                                                  busy = False
+                                                  Try
+                                                      s.Value.Invoke(top)
+                                                  Catch ex As Exception
+                                                      If failure Is Nothing Then failure = ex
+                                                      top.Close()
+                                                  End Try
+                                              End Sub))
         ElseIf waitingSince = Date.MaxValue Then
             waitingSince = Now
         ElseIf Now > waitingSince.AddSeconds(10) Then
             ' An unexpected screen is closed so that the test ends with its name instead of hanging.
             waitingSince = Date.MaxValue
-            If failure Is Nothing Then failure = New Exception("unexpected screen " & top.GetType.Name & " " & top.Text & " " & TextOf(top) & "; alerts: " & String.Join(" | ", Alerts))
+            If failure Is Nothing Then failure = New Exception("unexpected screen " & top.GetType.Name & " (waiting for " & If(steps.Count > 0, steps.Peek.Key.Name, "nothing") & ")" & " " & top.Text & " " & TextOf(top) & "; alerts: " & String.Join(" | ", Alerts))
             top.Close()
         End If
     End Sub
