@@ -8,6 +8,7 @@ Namespace My
             Application.SplashScreen.Show()
             ' The sleep below blocks the UI thread, so paint the splash now or it shows blank.
             Application.SplashScreen.Refresh()
+            System.Windows.Forms.Application.DoEvents()
             Threading.Thread.Sleep(2000)
             Application.SplashScreen.Close()
             ' Replaces the main form, so the app exits when the login window closes.
