@@ -401,7 +401,7 @@ Public Class frmComposeExcel
                         ' int_end_row is 0 only in row-list mode, because in range mode send_Click
                         ' rejects an end row of zero or less.
                         If int_end_row = 0 Then
-                            If frmSendFromExcel.DataGridView1.Rows(int_start_row).Cells(strCommand).Value.ToString = "" Then
+                            If frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(strCommand).Value.ToString = "" Then
                                 Exit For
                             End If
                         ElseIf int_start_row - 1 > int_end_row Then
@@ -855,7 +855,7 @@ Public Class frmComposeExcel
     End Sub
 
     Private Sub Templates_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Templates.SelectedIndexChanged
-        txtmsg.Text = msg_Text_Template(Templates.SelectedIndex)
+        If Templates.SelectedIndex >= 0 Then txtmsg.Text = msg_Text_Template(Templates.SelectedIndex)
     End Sub
 
     Private Sub command_Delete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles command_Delete.Click
@@ -901,6 +901,7 @@ Public Class frmComposeExcel
             End Select
             ' Only this exact reply removes the name locally; any other reply is just shown.
             If strResponse = "Successfully Deleted!!!" Then
+                msg_Text_Template = msg_Text_Template.Where(Function(strText, n) n <> Templates.Items.IndexOf(Templates.Text)).ToArray
                 Templates.Items.Remove(Templates.Text)
             End If
 
