@@ -1,14 +1,6 @@
 <TestClass()>
 Public Class ComposeTests
 
-    ''' <summary>The phone book files of the test's account are written beside the program.</summary>
-    <TestCleanup()>
-    Public Sub DeletePhoneBook()
-        For Each file As String In IO.Directory.GetFiles(Application.StartupPath, gstrSelvaLiaUserName & "SelvaLia*")
-            IO.File.Delete(file)
-        Next
-    End Sub
-
     Private Shared Sub Compose(ByVal main As SelvaLia.FrmSelvaLia, ByVal numbers As String, ByVal message As String)
         Expect(Of SelvaLia.frmSendSMS)(Sub(f)
                                            f.txtSndNum.Text = numbers
@@ -23,7 +15,7 @@ Public Class ComposeTests
     <TestMethod()>
     Public Sub SendsToTwoNumbers()
         Dim user As String = NewAccount(10)
-        Ui.Run(Sub() Compose(PhoneBookTests.OpenMain(), "9811111111,9822222222", "hello there"))
+        Ui.Run(Sub() Compose(OpenMain(), "9811111111,9822222222", "hello there"))
         Assert.AreEqual("2 Message(s) Sent Successfully", Alerts(0))
         Dim sent As List(Of SmsGateway.SentMessage) = Gw.SentLog(user)
         CollectionAssert.AreEqual(New String() {"9811111111", "9822222222"}, sent.Select(Function(m) m.Number).ToArray)
@@ -34,7 +26,7 @@ Public Class ComposeTests
     Public Sub RefusesMissingAndShortNumbers()
         Dim user As String = NewAccount(10)
         Ui.Run(Sub()
-                   Dim main As SelvaLia.FrmSelvaLia = PhoneBookTests.OpenMain()
+                   Dim main As SelvaLia.FrmSelvaLia = OpenMain()
                    Compose(main, "", "hello")
                    Compose(main, "981111111", "hello")
                End Sub)
@@ -47,7 +39,7 @@ Public Class ComposeTests
         NewAccount()
         Dim numbers As String = ""
         Ui.Run(Sub()
-                   Dim main As SelvaLia.FrmSelvaLia = PhoneBookTests.OpenMain()
+                   Dim main As SelvaLia.FrmSelvaLia = OpenMain()
                    PhoneBookTests.ExpectGroup("Friends", "Anil=9811111111")
                    main.ContactsToolStripMenuItem.PerformClick()
                    Expect(Of SelvaLia.frmSendSMS)(Sub(f)
@@ -72,7 +64,7 @@ Public Class ComposeTests
         Assert.AreEqual("<SelvaLia>0</SelvaLia>", reply)
         Dim rows As New List(Of String)
         Ui.Run(Sub()
-                   Dim main As SelvaLia.FrmSelvaLia = PhoneBookTests.OpenMain()
+                   Dim main As SelvaLia.FrmSelvaLia = OpenMain()
                    Expect(Of SelvaLia.frmScheduler)(Sub(f)
                                                         f.txt_to.Text = "9811111111"
                                                         f.txtMessage.Text = "later"

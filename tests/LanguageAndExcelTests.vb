@@ -5,13 +5,6 @@ Public Class LanguageAndExcelTests
 
     Private Shared ReadOnly Arabic As String = ChrW(&H645) & ChrW(&H631) & ChrW(&H62D) & ChrW(&H628) & ChrW(&H627)
 
-    Private Shared Function OpenMain() As SelvaLia.FrmSelvaLia
-        Dim main As SelvaLia.FrmSelvaLia = App.FrmSelvaLia
-        main.Show()
-        Pump(Function() Not main.BackgroundWorker1.IsBusy AndAlso Not main.pbSentSMS.Visible)
-        Return main
-    End Function
-
     ''' <summary>Answers the next MsgBox, which Mono shows as its internal MessageBoxForm.</summary>
     Private Shared Sub ExpectMsgBox(ByVal answer As DialogResult)
         Expect(Of Form)(Sub(f)

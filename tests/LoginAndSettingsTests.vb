@@ -29,13 +29,6 @@ Public Class LoginAndSettingsTests
         End Try
     End Sub
 
-    Private Shared Function OpenMain() As SelvaLia.FrmSelvaLia
-        Dim main As SelvaLia.FrmSelvaLia = App.FrmSelvaLia
-        main.Show()
-        Pump(Function() Not main.BackgroundWorker1.IsBusy AndAlso Not main.pbSentSMS.Visible)
-        Return main
-    End Function
-
     Private Shared Sub Mouse(ByVal f As Form, ByVal name As String)
         Dim args As New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)
         GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {args})

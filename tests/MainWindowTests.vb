@@ -10,13 +10,6 @@ Public Class MainWindowTests
         main.cmdMsgSend.PerformClick()
     End Sub
 
-    Private Shared Function OpenMain() As SelvaLia.FrmSelvaLia
-        Dim main As SelvaLia.FrmSelvaLia = App.FrmSelvaLia
-        main.Show()
-        Pump(Function() Not main.BackgroundWorker1.IsBusy AndAlso Not main.pbSentSMS.Visible)
-        Return main
-    End Function
-
     <TestMethod()>
     Public Sub SendsToTwoNumbersAndReloadsTheHistory()
         Dim user As String = NewAccount(10)

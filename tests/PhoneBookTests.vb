@@ -1,21 +1,6 @@
 <TestClass()>
 Public Class PhoneBookTests
 
-    ''' <summary>The phone book files of the test's account are written beside the program.</summary>
-    <TestCleanup()>
-    Public Sub DeletePhoneBook()
-        For Each file As String In IO.Directory.GetFiles(Application.StartupPath, gstrSelvaLiaUserName & "SelvaLia*")
-            IO.File.Delete(file)
-        Next
-    End Sub
-
-    Friend Shared Function OpenMain() As SelvaLia.FrmSelvaLia
-        Dim main As SelvaLia.FrmSelvaLia = App.FrmSelvaLia
-        main.Show()
-        Pump(Function() Not main.BackgroundWorker1.IsBusy AndAlso Not main.pbSentSMS.Visible)
-        Return main
-    End Function
-
     ''' <summary>A picture box has no PerformClick; a mouse click reaches its Click event through OnClick.</summary>
     Friend Shared Sub ClickPicture(ByVal picture As PictureBox)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(picture, New Object() {EventArgs.Empty})

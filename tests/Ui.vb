@@ -39,6 +39,14 @@ Friend Module Ui
         Return user
     End Function
 
+    ''' <summary>The main window, once its first history load has ended.</summary>
+    Public Function OpenMain() As SelvaLia.FrmSelvaLia
+        Dim main As SelvaLia.FrmSelvaLia = App.FrmSelvaLia
+        main.Show()
+        Pump(Function() Not main.BackgroundWorker1.IsBusy AndAlso Not main.pbSentSMS.Visible)
+        Return main
+    End Function
+
     Public Function Gw() As SmsGateway.Gateway
         Return gateway
     End Function
@@ -71,6 +79,10 @@ Friend Module Ui
                      End Try
                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
                          f.Dispose()
+                     Next
+                     ' The phone book files of the test's account are written beside the program.
+                     For Each file As String In IO.Directory.GetFiles(Application.StartupPath, gstrSelvaLiaUserName & "SelvaLia*")
+                         IO.File.Delete(file)
                      Next
                      done.Set()
                  End Sub)
