@@ -176,6 +176,7 @@ Partial Class FrmProxySettings
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(215, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(215, Byte), Integer))
         Me.CancelButton = Me.btnCancel
+        Me.Text = "Proxy Setup"
         Me.ClientSize = New System.Drawing.Size(343, 254)
         Me.ControlBox = False
         Me.Controls.Add(Me.Panel2)
@@ -186,7 +187,6 @@ Partial Class FrmProxySettings
         Me.Name = "FrmProxySettings"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "Proxy Setup"
         Me.Panel1.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()

@@ -99,6 +99,7 @@ Partial Class frmAboutValreRia
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(215, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(215, Byte), Integer))
+        Me.Text = "Contact Us"
         Me.ClientSize = New System.Drawing.Size(343, 168)
         Me.ControlBox = False
         Me.Controls.Add(Me.Panel2)
@@ -109,7 +110,6 @@ Partial Class frmAboutValreRia
         Me.Name = "frmAboutValreRia"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "Contact Us"
         Me.Panel1.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()

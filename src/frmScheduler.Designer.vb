@@ -186,6 +186,7 @@ Partial Class frmScheduler
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(215, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(215, Byte), Integer))
         Me.CancelButton = Me.btnCancel
+        Me.Text = "Scheduler"
         Me.ClientSize = New System.Drawing.Size(400, 332)
         Me.ControlBox = False
         Me.Controls.Add(Me.Panel2)
@@ -196,7 +197,6 @@ Partial Class frmScheduler
         Me.Name = "frmScheduler"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "Scheduler"
         CType(Me.pbPhoneBook, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel1.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)

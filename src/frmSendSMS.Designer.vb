@@ -193,6 +193,7 @@ Partial Class frmSendSMS
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(215, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(215, Byte), Integer))
         Me.CancelButton = Me.But_Cancel
+        Me.Text = "Compose"
         Me.ClientSize = New System.Drawing.Size(400, 302)
         Me.ControlBox = False
         Me.Controls.Add(Me.Panel2)
@@ -203,7 +204,6 @@ Partial Class frmSendSMS
         Me.Name = "frmSendSMS"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "Compose"
         Me.Panel1.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()

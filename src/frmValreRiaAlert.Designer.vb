@@ -102,6 +102,7 @@ Partial Class frmValreRiaAlert
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(215, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(215, Byte), Integer))
         Me.CancelButton = Me.btnCancel
+        Me.Text = "SelvaLia"
         Me.ClientSize = New System.Drawing.Size(360, 200)
         Me.ControlBox = False
         Me.Controls.Add(Me.Panel2)
@@ -112,7 +113,6 @@ Partial Class frmValreRiaAlert
         Me.Name = "frmValreRiaAlert"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "SelvaLia"
         Me.Panel1.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
         Me.ResumeLayout(False)
