@@ -477,11 +477,13 @@ L1:
 
     ''' <summary>
     ''' DataBindings is cleared further down on every run, so the grid is rebound to the newest
-    ''' dtset on each completion.
+    ''' dtset on each completion. The grid is unbound from the disposed set first, or it throws
+    ''' when it paints.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         Try
             If DataGridView1.DataBindings.Count < 1 Then
+                DataGridView1.DataSource = Nothing
                 DataGridView1.DataSource = dtset
                 DataGridView1.DataMember = "sentSMS"
             End If
@@ -602,10 +604,10 @@ L1:
     Private Sub txtMsg_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtMsg.MouseDown
 
         If e.Button = System.Windows.Forms.MouseButtons.Right Then
-            ' These items are looked up by their Name. The key lookup ignores case, so "Resend"
-            ' still finds ReSendToolStripMenuItem. Renaming an item in the designer makes the
+            ' These items are looked up by their Name, and the key lookup may be case-sensitive,
+            ' so each key is spelt as its item's Name. Renaming an item in the designer makes the
             ' lookup return Nothing.
-            DataGridView1.ContextMenuStrip.Items("ResendToolStripMenuItem").Enabled = False
+            DataGridView1.ContextMenuStrip.Items("ReSendToolStripMenuItem").Enabled = False
             DataGridView1.ContextMenuStrip.Items("RefreshToolStripMenuItem").Enabled = False
 
             If DataGridView1.ContextMenuStrip.Items("PasteToolStripMenuItem").Enabled = False Then
@@ -625,7 +627,7 @@ L1:
 
         If e.Button = System.Windows.Forms.MouseButtons.Right Then
 
-            DataGridView1.ContextMenuStrip.Items("ResendToolStripMenuItem").Enabled = False
+            DataGridView1.ContextMenuStrip.Items("ReSendToolStripMenuItem").Enabled = False
             DataGridView1.ContextMenuStrip.Items("RefreshToolStripMenuItem").Enabled = False
 
             If DataGridView1.ContextMenuStrip.Items("PasteToolStripMenuItem").Enabled = False Then

@@ -100,9 +100,10 @@ Public Class frmLogin
             End With
             mysetting = Nothing
             Me.Hide()
-            FrmSelvaLia.ShowDialog()
-            ' Closing the main form ends the program.
-            Me.Close()
+            ' Closing the main form ends the program. It is not shown as a dialog: under Mono an
+            ' Application.Exit inside a dialog's loop ends only that loop.
+            AddHandler FrmSelvaLia.FormClosed, Sub() Me.Close()
+            FrmSelvaLia.Show()
         End If
     End Sub
 

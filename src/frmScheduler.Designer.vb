@@ -19,6 +19,7 @@ Partial Class frmScheduler
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmScheduler))
         Me.lblTo = New System.Windows.Forms.Label
         Me.txt_to = New System.Windows.Forms.TextBox
         Me.pbPhoneBook = New System.Windows.Forms.PictureBox
@@ -62,6 +63,7 @@ Partial Class frmScheduler
         Me.pbPhoneBook.BackColor = System.Drawing.Color.FromArgb(CType(CType(1, Byte), Integer), CType(CType(116, Byte), Integer), CType(CType(178, Byte), Integer))
         Me.pbPhoneBook.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.pbPhoneBook.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.pbPhoneBook.Image = CType(resources.GetObject("pbPhoneBook.Image"), System.Drawing.Image)
         Me.pbPhoneBook.Location = New System.Drawing.Point(268, 28)
         Me.pbPhoneBook.Name = "pbPhoneBook"
         Me.pbPhoneBook.Size = New System.Drawing.Size(23, 22)

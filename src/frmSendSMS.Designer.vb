@@ -19,6 +19,7 @@ Partial Class frmSendSMS
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmSendSMS))
         Me.Label2 = New System.Windows.Forms.Label
         Me.btnMsgclear = New System.Windows.Forms.Button
         Me.Panel1 = New System.Windows.Forms.Panel
@@ -148,6 +149,7 @@ Partial Class frmSendSMS
         Me.PBPhoneBook.BackColor = System.Drawing.Color.FromArgb(CType(CType(1, Byte), Integer), CType(CType(116, Byte), Integer), CType(CType(178, Byte), Integer))
         Me.PBPhoneBook.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PBPhoneBook.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PBPhoneBook.Image = CType(resources.GetObject("PBPhoneBook.Image"), System.Drawing.Image)
         Me.PBPhoneBook.Location = New System.Drawing.Point(268, 28)
         Me.PBPhoneBook.Name = "PBPhoneBook"
         Me.PBPhoneBook.Size = New System.Drawing.Size(23, 22)

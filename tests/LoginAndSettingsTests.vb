@@ -34,30 +34,63 @@ Public Class LoginAndSettingsTests
         GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {args})
     End Sub
 
+    ''' <summary>
+    ''' Logs in as the program does, with the login as the main form of the thread's loop, and hands
+    ''' the main window to leave once it has loaded. True when the loop ended; a watchdog ends a
+    ''' loop that is still running after 15 s.
+    ''' </summary>
+    Private Shared Function LoginAndLeave(ByVal user As String, ByVal leave As Action(Of SelvaLia.FrmSelvaLia)) As Boolean
+        Dim login As SelvaLia.frmLogin = App.frmLogin
+        login.txtUserName.Text = user
+        login.txtPassword.Text = "pw" & user
+        login.chkRemember.Checked = True
+        Dim context As New ApplicationContext(login)
+        Dim stuck As Boolean = False
+        Dim watchdog As New System.Windows.Forms.Timer With {.Interval = 15000}
+        AddHandler watchdog.Tick, Sub()
+                                      stuck = True
+                                      context.MainForm = Nothing
+                                      context.ExitThread()
+                                  End Sub
+        Dim poll As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler poll.Tick, Sub()
+                                  Dim main As SelvaLia.FrmSelvaLia = Application.OpenForms.OfType(Of SelvaLia.FrmSelvaLia).FirstOrDefault
+                                  If main IsNot Nothing AndAlso Not main.BackgroundWorker1.IsBusy AndAlso Not main.pbSentSMS.Visible Then
+                                      poll.Stop()
+                                      main.BeginInvoke(New MethodInvoker(Sub() leave(main)))
+                                  End If
+                              End Sub
+        AddHandler login.Shown, Sub() login.BeginInvoke(New MethodInvoker(Sub() login.btnLogin.PerformClick()))
+        watchdog.Start()
+        poll.Start()
+        Application.Run(context)
+        watchdog.Dispose()
+        poll.Dispose()
+        Return Not stuck
+    End Function
+
     <TestMethod()>
     Public Sub GoodLoginOpensTheMainWindowAndRemembersThePassword()
         Dim user As String = NewAccount()
         SetUserNamePassword("", "")
         RunThroughProxy(Sub()
                             Dim login As SelvaLia.frmLogin = App.frmLogin
-                            login.Show()
-                            login.txtUserName.Text = user
-                            login.txtPassword.Text = "pw" & user
-                            login.chkRemember.Checked = True
-                            Expect(Of SelvaLia.FrmSelvaLia)(Sub(main)
-                                                                Assert.AreEqual(user, gstrSelvaLiaUserName)
-                                                                Assert.AreEqual("pw" & user, gstrSelvaLiaUserPasswd)
-                                                                Pump(Function() Not main.BackgroundWorker1.IsBusy AndAlso Not main.pbSentSMS.Visible)
-                                                                main.Close()
-                                                            End Sub)
-                            login.btnLogin.PerformClick()
+                            Assert.IsTrue(LoginAndLeave(user, Sub(main) main.Close()))
                             Assert.IsTrue(login.IsDisposed)
+                            Assert.AreEqual(user, gstrSelvaLiaUserName)
+                            Assert.AreEqual("pw" & user, gstrSelvaLiaUserPasswd)
                             Dim again As SelvaLia.frmLogin = App.frmLogin
                             again.Show()
                             Assert.AreEqual(user, again.txtUserName.Text)
                             Assert.AreEqual("pw" & user, again.txtPassword.Text)
                             Assert.IsTrue(again.chkRemember.Checked)
                         End Sub)
+    End Sub
+
+    <TestMethod()>
+    Public Sub ExitInTheMainWindowEndsTheProgramLoop()
+        Dim user As String = NewAccount()
+        RunThroughProxy(Sub() Assert.IsTrue(LoginAndLeave(user, Sub(main) main.tlbExit.PerformClick())))
     End Sub
 
     <TestMethod()>

@@ -93,4 +93,37 @@ Public Class MainWindowTests
                    Assert.AreEqual(main.DataGridView1.Rows(0).Cells(1).Value, main.txtMsg.Text)
                End Sub)
     End Sub
+
+    <TestMethod()>
+    Public Sub ASecondSendAndARefreshReloadTheFilledHistory()
+        NewAccount(10)
+        Ui.Run(Sub()
+                   Dim main As SelvaLia.FrmSelvaLia = OpenMain()
+                   Send(main, "9811111111", "first")
+                   Pump(Function() main.DataGridView1.Rows.Count = 1 AndAlso Not main.pbSentSMS.Visible)
+                   Send(main, "9822222222", "second")
+                   Pump(Function() main.DataGridView1.Rows.Count = 2 AndAlso Not main.pbSentSMS.Visible)
+                   main.DataGridView1.Refresh()
+                   main.RefreshToolStripMenuItem.PerformClick()
+                   Pump(Function() Not main.pbSentSMS.Visible)
+                   main.DataGridView1.Refresh()
+                   Assert.AreEqual("second", main.DataGridView1.Rows(1).Cells(1).Value)
+               End Sub)
+    End Sub
+
+    <TestMethod()>
+    Public Sub RightClickOnTheBoxesEnablesOnlyTheEditItems()
+        NewAccount()
+        Ui.Run(Sub()
+                   Dim main As SelvaLia.FrmSelvaLia = OpenMain()
+                   Dim rightDown As New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)
+                   Dim onMouseDown As Reflection.MethodInfo = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                   For Each box As TextBox In New TextBox() {main.txtNumber, main.txtMsg}
+                       onMouseDown.Invoke(main.DataGridView1, New Object() {rightDown})
+                       onMouseDown.Invoke(box, New Object() {rightDown})
+                       Assert.IsFalse(main.ReSendToolStripMenuItem.Enabled Or main.RefreshToolStripMenuItem.Enabled, box.Name)
+                       Assert.IsTrue(main.CutToolStripMenuItem.Enabled And main.PasteToolStripMenuItem.Enabled, box.Name)
+                   Next
+               End Sub)
+    End Sub
 End Class
