@@ -84,6 +84,68 @@ Module GlobalModule
         gstrSelvaLiaUserPasswd = Password
 
     End Sub
+    ''' <summary>
+    ''' The text shown for the account error code of a &lt;Login&gt; reply.
+    ''' </summary>
+    Public Function LoginErrorText(ByVal intErrorCode As Integer) As String
+        Select Case intErrorCode
+            Case 2
+                Return "Invalid UserName"
+            Case 3
+                Return "Invalid Password"
+            Case 110
+                Return "Account Blocked"
+            Case 6
+                Return "Invalid Installation.Please Contact ValreRia"
+            Case Else
+                Return "Cannot Proceed.Please Try Later"
+        End Select
+    End Function
+    ''' <summary>
+    ''' The text shown for a reply to a send to strNumbers, read as the main window reads it;
+    ''' strDone completes the success text, as in "2 Message(s) Sent Successfully". A timeout or a
+    ''' missing page reaches the status Select as it is, where comparing it with a number throws.
+    ''' </summary>
+    Public Function SendReplyText(ByVal strResponse1 As String, ByVal strNumbers As String, ByVal strDone As String) As String
+        Select Case strResponse1
+            Case "Request Timed Out"
+                GoTo L1
+            Case "Page Cannot Be Found"
+                GoTo L1
+            Case "Error connecting to Site"
+                Return strResponse1
+        End Select
+        If strResponse1.StartsWith("<ERROR>") Or strResponse1.StartsWith("You can send SMS") Then
+            Return strResponse1
+        End If
+        strResponse1 = strResponse1.Trim()
+        If strResponse1.StartsWith("<SelvaLia>") = False Or strResponse1.EndsWith("</SelvaLia>") = False Then
+            Return strResponse1
+        End If
+        strResponse1 = strResponse1.Replace("<SelvaLia>", "")
+        strResponse1 = strResponse1.Replace("</SelvaLia>", "")
+        If strResponse1.StartsWith("<Login>") Then
+            strResponse1 = strResponse1.Replace("<Login>", "")
+            strResponse1 = strResponse1.Replace("</Login>", "")
+            Return LoginErrorText(CInt(strResponse1))
+        End If
+        strResponse1 = CStr(CInt(strResponse1))
+L1:
+        Select Case strResponse1
+            Case 0
+                Return UBound(Split(Trim(strNumbers), ",")) + 1 & " Message(s) " & strDone & " Successfully"
+            Case 1
+                Return "Credits Expired"
+            Case 2
+                Return "Total Credits Insufficient"
+            Case 3
+                Return "No Balance"
+            Case 420
+                Return "Internal Server Error"
+            Case Else
+                Return "Temporary Problem Encountered"
+        End Select
+    End Function
 #End Region
 
 End Module

@@ -63,20 +63,11 @@ Public Class frmLogin
                     strResponse = strResponse.Replace("<Login>", "")
                     strResponse = strResponse.Replace("</Login>", "")
                     ' CInt throws if the login body is not numeric.
-                    Select Case CInt(strResponse)
-                        Case 0
-                            bLoggedIn = True
-                        Case 2
-                            ShowMessage("Invalid UserName")
-                        Case 3
-                            ShowMessage("Invalid Password")
-                        Case 110
-                            ShowMessage("Account Blocked")
-                        Case 6
-                            ShowMessage("Invalid Installation.Please Contact ValreRia")
-                        Case Else
-                            ShowMessage("Cannot Proceed.Please Try Later")
-                    End Select
+                    If CInt(strResponse) = 0 Then
+                        bLoggedIn = True
+                    Else
+                        ShowMessage(LoginErrorText(CInt(strResponse)))
+                    End If
                 Else
                     ShowMessage("Cannot Proceed.Please Try Later")
                 End If

@@ -16,7 +16,6 @@ Public Class frmSendSMS
 
         Try
             If Trim(txtSndNum.Text) = "" Then
-                txtSndNum.Text.Trim()
                 txtSndNum.Focus()
                 ShowMessage("Please enter mobile number(s)")
                 Exit Sub
@@ -37,7 +36,6 @@ Public Class frmSendSMS
             End If
 
             If Trim(txtSndmsg.Text) = "" Then
-                txtSndmsg.Text.Trim()
                 txtSndmsg.Focus()
                 ShowMessage("Please enter message")
                 Exit Sub
@@ -76,70 +74,7 @@ Public Class frmSendSMS
 
             xmlhttpClass = New ClsPostInfo(gstrServerIp, gstrServerPort)
             strResponse1 = xmlhttpClass.PostInfo("SMS_compose_v1.asp", strParams)
-            Select Case strResponse1
-                Case "Request Timed Out"
-                    GoTo L1
-                Case "Page Cannot Be Found"
-                    GoTo L1
-                Case "Error connecting to Site"
-                    ShowMessage(strResponse1)
-                    Exit Sub
-            End Select
-            If strResponse1.StartsWith("<ERROR>") Then
-                ShowMessage(strResponse1)
-                Exit Sub
-            End If
-
-            If strResponse1.StartsWith("You can send SMS") Then
-                ShowMessage(strResponse1)
-                Exit Sub
-            End If
-            strResponse1 = strResponse1.Trim()
-            If strResponse1.StartsWith("<SelvaLia>") = False Or strResponse1.EndsWith("</SelvaLia>") = False Then
-                ShowMessage(strResponse1)
-                Exit Sub
-            End If
-            strResponse1 = strResponse1.Replace("<SelvaLia>", "")
-            strResponse1 = strResponse1.Replace("</SelvaLia>", "")
-            If strResponse1.StartsWith("<Login>") Then
-                strResponse1 = strResponse1.Replace("<Login>", "")
-                strResponse1 = strResponse1.Replace("</Login>", "")
-                Dim intErrorCode As Integer = CInt(strResponse1)
-                Select Case intErrorCode
-                    Case 2
-                        ShowMessage("Invalid UserName")
-
-                    Case 3
-                        ShowMessage("Invalid Password")
-
-                    Case 110
-                        ShowMessage("Account Blocked")
-
-                    Case 6
-                        ShowMessage("Invalid Installation.Please Contact ValreRia")
-
-                    Case Else
-                        ShowMessage("Cannot Proceed.Please Try Later")
-                End Select
-
-                Exit Sub
-            End If
-            strResponse1 = CStr(CInt(strResponse1))
-L1:
-            Select Case strResponse1
-                Case 0
-                    ShowMessage(UBound(Split(Trim(txtSndNum.Text), ",")) + 1 & " Message(s) Sent Successfully")
-                Case 1
-                    ShowMessage("Credits Expired")
-                Case 2
-                    ShowMessage("Total Credits Insufficient")
-                Case 3
-                    ShowMessage("No Balance")
-                Case 420
-                    ShowMessage("Internal Server Error")
-                Case Else
-                    ShowMessage("Temporary Problem Encountered")
-            End Select
+            ShowMessage(SendReplyText(strResponse1, txtSndNum.Text, "Sent"))
 
         Catch ex As Exception
             ShowMessage(ex.Message)

@@ -39,18 +39,7 @@ Public Class frmSentsms
                     strdata = strdata.Replace("<Login>", "")
                     strdata = strdata.Replace("</Login>", "")
                     ' CInt throws if the login body is not numeric, which the Catch block shows.
-                    Select Case CInt(strdata)
-                        Case 2
-                            ShowMessage("Invalid UserName")
-                        Case 3
-                            ShowMessage("Invalid Password")
-                        Case 110
-                            ShowMessage("Account Blocked")
-                        Case 6
-                            ShowMessage("Invalid Installation.Please Contact ValreRia")
-                        Case Else
-                            ShowMessage("Cannot Proceed.Please Try Later")
-                    End Select
+                    ShowMessage(LoginErrorText(CInt(strdata)))
                     Exit Sub
                 End If
             End If
