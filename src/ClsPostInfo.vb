@@ -14,6 +14,7 @@ Public Class ClsPostInfo
 
     Private strPostInfo As String = ""
     Private posturl As String = ""
+    Private strPage As String = ""
     Private strReturnvalue As String = ""
     Private IsThreadKilled As Boolean = False
 
@@ -46,11 +47,14 @@ Public Class ClsPostInfo
 
     ''' <summary>
     ''' Blocks the caller, checking every 200 ms until the worker thread ends, then returns whatever
-    ''' the worker stored.
+    ''' the worker stored. Each call starts from the base URL and an empty reply, so one instance
+    ''' can post more than once.
     ''' </summary>
     Public Function PostInfo(ByVal strUrl As String, ByVal strPostData As String) As String
-        posturl = posturl + strUrl
+        strPage = strUrl
         strPostInfo = strPostData
+        strReturnvalue = ""
+        IsThreadKilled = False
         Dim objpostthread As New System.Threading.Thread(AddressOf postdata)
         objpostthread.Start()
         While IsThreadKilled = False
@@ -81,7 +85,7 @@ Public Class ClsPostInfo
         Dim Webresponseobj As HttpWebResponse
         Try
 
-            httpWebobj = WebRequest.Create(posturl)
+            httpWebobj = WebRequest.Create(posturl + strPage)
             httpWebobj.ProtocolVersion = New Version(1, 1)
             httpWebobj.ContentType = "application/x-www-form-urlencoded"
             httpWebobj.ContentLength = strPostInfo.Length
@@ -147,15 +151,17 @@ Public Class ClsPostInfo
             If Not ex.Response Is Nothing Then
                 Dim myresponse = New StreamReader(ex.Response.GetResponseStream())
                 strReturnvalue = "<ERROR>" & myresponse.ReadToEnd() & "</ERROR>"
+                ex.Response.Close()
             Else
-                strReturnvalue = "<ERROR>" & ex.Message
+                strReturnvalue = "<ERROR>" & ex.Message & "</ERROR>"
             End If
         Catch ex As Exception
             strReturnvalue = "<ERROR>" & ex.Message + "</ERROR>"
         Finally
             ' This runs on every path, so any reply that mentions the gateway host is replaced
-            ' with the no-connection message.
+            ' with the no-connection message, and the response is closed to free its connection.
             If strReturnvalue.Contains("www.textgateway.example") Then strReturnvalue = "<ERROR>No internet Connection Exists.Please try Later.</ERROR>"
+            If Webresponseobj IsNot Nothing Then Webresponseobj.Close()
             httpWebobj = Nothing
             Webresponseobj = Nothing
             SettingsObj = Nothing

@@ -73,10 +73,13 @@ Public Class ComposeArabicSMS
                 frmValreRiaAlert.btnOk.Text = "Yes"
                 frmValreRiaAlert.btnOk.DialogResult = Windows.Forms.DialogResult.Yes
                 frmValreRiaAlert.btnCancel.DialogResult = Windows.Forms.DialogResult.No
-                ' Only an explicit No aborts; Yes goes on to send the long message.
-                If frmValreRiaAlert.ShowDialog = Windows.Forms.DialogResult.No Then
+                ' Only Yes goes on to send the long message; No and the close box (Cancel) abort.
+                ' The prompt is closed either way, so the next alert opens with its own captions.
+                If frmValreRiaAlert.ShowDialog <> Windows.Forms.DialogResult.Yes Then
+                    frmValreRiaAlert.Close()
                     Exit Sub
                 End If
+                frmValreRiaAlert.Close()
             ElseIf Len(strInput) > 755 Then
                 ShowMessage("SMS Message Contains More Than 188 Characters")
                 Exit Sub
@@ -103,6 +106,7 @@ Public Class ComposeArabicSMS
                       "message=" & System.Web.HttpUtility.UrlEncode(strInput)
             objPostInfo = New ClsPostInfo(gstrServerIp, gstrServerPort)
             objResponse = objPostInfo.PostInfo("SMS_Compose_v1.asp", strInfo)
+            ' The first two go to the result Select below, which shows them.
             Select Case objResponse
                 Case "Request Timed Out" ' This string value should be returned by all the web servers if they cant be reached
                 Case "Page Cannot Be Found"
@@ -163,6 +167,8 @@ Public Class ComposeArabicSMS
             End Select
 Label:
             Select Case objResponse
+                Case "Request Timed Out", "Page Cannot Be Found"
+                    ShowMessage(objResponse)
                 Case 0
                     ' Counts comma-separated entries, e.g. "a,b,c" has UBound 2, so 3 messages.
                     ShowMessage(UBound(Split(Trim(txtSndNum.Text), ",", , vbBinaryCompare)) + 1 & " Message(s) Sent Successfully")

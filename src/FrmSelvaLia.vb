@@ -242,15 +242,18 @@ Public Class FrmSelvaLia
                 frmValreRiaAlert.btnOk.Text = "Yes"
                 frmValreRiaAlert.btnOk.DialogResult = System.Windows.Forms.DialogResult.Yes
                 frmValreRiaAlert.btnCancel.DialogResult = System.Windows.Forms.DialogResult.No
-                If frmValreRiaAlert.ShowDialog() = System.Windows.Forms.DialogResult.No Then
+                ' Only Yes sends; No and the close box (Cancel) close the prompt, so the next
+                ' alert opens with its own captions.
+                If frmValreRiaAlert.ShowDialog() <> System.Windows.Forms.DialogResult.Yes Then
+                    frmValreRiaAlert.Close()
                     Exit Sub
                 End If
             ElseIf Len(strMessage) > 460 Then
                 ShowMessage("SMS Message Contains More Than 460 Characters ")
                 Exit Sub
             End If
-            ' The alert form was not closed after the Yes/No prompt, so the same instance is
-            ' reused by later messages. Its captions must be put back here.
+            ' After Yes the alert form was not closed, so the same instance is reused by later
+            ' messages. Its captions must be put back here.
             frmValreRiaAlert.btnCancel.Text = "Cancel"
             frmValreRiaAlert.btnOk.Text = "OK"
 
@@ -273,7 +276,7 @@ Public Class FrmSelvaLia
             xmlhttpClass = New ClsPostInfo(gstrServerIp, gstrServerPort)
             strResponse1 = xmlhttpClass.PostInfo("SMS_compose_v1.asp", strParams)
             ' These fixed strings are what PostInfo returns on transport failure. The first two
-            ' skip response parsing and go straight to the status Select.
+            ' skip response parsing and go straight to the status Select, which shows them.
             Select Case strResponse1
                 Case "Request Timed Out"
                     GoTo L1
@@ -331,6 +334,8 @@ Public Class FrmSelvaLia
             strResponse1 = CStr(CInt(strResponse1))
 L1:
             Select Case strResponse1
+                Case "Request Timed Out", "Page Cannot Be Found"
+                    ShowMessage(strResponse1)
                 Case 0
                     ' The count is the number of comma-separated entries in the box. For example,
                     ' "9811,9822,9833" gives UBound 2 + 1 = 3.
@@ -455,10 +460,12 @@ L1:
                 dtset.Tables.Add(dtTable)
             End If
         Catch e1 As System.Data.DataException
-            dtset.Tables.Clear()
+            dtset = New DataSet
             dtset.Tables.Add(dtTable)
         Catch ex As Exception
-            dtset.Dispose()
+            dtset?.Dispose()
+            ' The error reaches RunWorkerCompleted, which shows it.
+            Throw
         Finally
             dtTable.Dispose()
             dtTable = Nothing
@@ -482,6 +489,7 @@ L1:
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then ShowMessage(e.Error.Message)
             If DataGridView1.DataBindings.Count < 1 Then
                 DataGridView1.DataSource = Nothing
                 DataGridView1.DataSource = dtset
@@ -671,8 +679,8 @@ L1:
             If Not String.IsNullOrEmpty(txtMsg.SelectedText) Then
                 Clipboard.SetText(txtMsg.SelectedText)
             End If
-        ElseIf ContextMenuStrip1.SourceControl.Equals(DataGridView1) AndAlso DataGridView1.SelectedCells.Count > 0 Then
-            Clipboard.SetText(CType(DataGridView1.SelectedCells(0).Value, String))
+        ElseIf ContextMenuStrip1.SourceControl.Equals(DataGridView1) AndAlso DataGridView1.SelectedCells.Count > 0 AndAlso Not String.IsNullOrEmpty(Convert.ToString(DataGridView1.SelectedCells(0).Value)) Then
+            Clipboard.SetText(Convert.ToString(DataGridView1.SelectedCells(0).Value))
         End If
     End Sub
 

@@ -41,8 +41,10 @@ Public Class Frmtreeview
                 isparent = True
                 Me.Cursor = Cursors.WaitCursor
                 For i As Integer = 0 To e.Node.Nodes.Count - 1
+                    ' Only contacts whose state changes are added to or removed from the lists.
+                    Dim blnWasChecked As Boolean = eItem.Nodes(i).Checked
                     eItem.Nodes(i).Checked = eItem.Checked
-                    If eItem.Checked Then
+                    If eItem.Checked And Not blnWasChecked Then
                         If String.IsNullOrEmpty(ActualMNos) Then
                             ' Index 2 is the number; a name containing ':' or ',' would throw off
                             ' both lists.
@@ -54,7 +56,7 @@ Public Class Frmtreeview
                             ActualMNos = ActualMNos & "," & data(2).ToString()
                             FrmSelvaLia.treeviewdata = FrmSelvaLia.treeviewdata & "," & eItem.Nodes(i).ImageKey
                         End If
-                    ElseIf eItem.Checked = Nothing Then
+                    ElseIf eItem.Checked = Nothing And blnWasChecked Then
                         data = Split(eItem.Nodes(i).ImageKey.ToString(), ":")
                         If ActualMNos.Contains(data(2).ToString()) Then
                             ' Removing the number with one neighbouring comma keeps the list well
@@ -214,6 +216,13 @@ Public Class Frmtreeview
 
                     ChildNode.Text = ParentRow("name") & "   " & "--" & "   " & ParentRow("mobile_number")
                     ParentNode.Nodes.Add(ParentRow("mobile_number").ToString, ChildNode.Text, ParentRow("group_id") & ":" & ParentRow("name") & ":" & ParentRow("mobile_number").ToString)
+                    ' The new contact is unchecked, so a group checked by an earlier contact is
+                    ' unchecked again.
+                    If ParentNode.Checked Then
+                        checkedduetochilds = True
+                        ParentNode.Checked = False
+                        checkedduetochilds = False
+                    End If
                     ' A contact is prechecked only if the caller's box still holds its number and
                     ' treeviewdata has this exact group, name and number, so the same number in
                     ' another group stays unchecked. Setting Checked runs AfterCheck, which adds

@@ -104,7 +104,7 @@ Module GlobalModule
     ''' <summary>
     ''' The text shown for a reply to a send to strNumbers, read as the main window reads it;
     ''' strDone completes the success text, as in "2 Message(s) Sent Successfully". A timeout or a
-    ''' missing page reaches the status Select as it is, where comparing it with a number throws.
+    ''' missing page reaches the status Select as it is, which returns it.
     ''' </summary>
     Public Function SendReplyText(ByVal strResponse1 As String, ByVal strNumbers As String, ByVal strDone As String) As String
         Select Case strResponse1
@@ -132,6 +132,8 @@ Module GlobalModule
         strResponse1 = CStr(CInt(strResponse1))
 L1:
         Select Case strResponse1
+            Case "Request Timed Out", "Page Cannot Be Found"
+                Return strResponse1
             Case 0
                 Return UBound(Split(Trim(strNumbers), ",")) + 1 & " Message(s) " & strDone & " Successfully"
             Case 1

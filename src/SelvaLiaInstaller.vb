@@ -34,9 +34,10 @@
     Public Overrides Sub Install(ByVal stateSaver As System.Collections.IDictionary)
         MyBase.Install(stateSaver)
 
-        ' The same file is deleted again in AfterInstall and Committed. File.Delete does nothing
+        ' The package left in the install folder (that of the installed assembly, not of the setup
+        ' host) is deleted here and again in AfterInstall and Committed. File.Delete does nothing
         ' when the file is already gone, but only Committed catches other errors.
-        System.IO.File.Delete(Application.StartupPath & "\dotnetfx.exe")
+        System.IO.File.Delete(System.IO.Path.GetDirectoryName(Me.GetType.Assembly.Location) & "\dotnetfx.exe")
 
     End Sub
     <System.Security.Permissions.SecurityPermission(System.Security.Permissions.SecurityAction.Demand)> _
@@ -62,7 +63,7 @@
     End Sub
     Private Sub RankSMSInstaller_AfterInstall(ByVal sender As Object, ByVal e As System.Configuration.Install.InstallEventArgs) Handles Me.AfterInstall
 
-        System.IO.File.Delete(Application.StartupPath & "\dotnetfx.exe")
+        System.IO.File.Delete(System.IO.Path.GetDirectoryName(Me.GetType.Assembly.Location) & "\dotnetfx.exe")
 
     End Sub
 
@@ -82,7 +83,7 @@
     Private Sub RankSMSInstaller_Committed(ByVal sender As Object, ByVal e As System.Configuration.Install.InstallEventArgs) Handles Me.Committed
         ' Errors are swallowed here so that a failed delete does not fail the commit step.
         Try
-            System.IO.File.Delete(Application.StartupPath & "\dotnetfx.exe")
+            System.IO.File.Delete(System.IO.Path.GetDirectoryName(Me.GetType.Assembly.Location) & "\dotnetfx.exe")
 
         Catch ex As Exception
 

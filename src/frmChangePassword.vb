@@ -67,7 +67,7 @@ Public Class frmChangePassword
                     End If
                     strResultData = strResultData.Replace("<SelvaLia>", "")
                     strResultData = strResultData.Replace("</SelvaLia>", "")
-                    strResultData.Trim()
+                    strResultData = strResultData.Trim()
                     If strResultData.StartsWith("<Login>") Then
                         strResultData = strResultData.Replace("<Login>", "")
                         strResultData = strResultData.Replace("</Login>", "")
@@ -101,11 +101,12 @@ Public Class frmChangePassword
                 ' The string is converted to a number for this comparison, so the reply "0"
                 ' matches 0.
                 Case 0
-                    gstrSelvaLiaUserPasswd = txtpasswd.Text
+                    ' The trimmed password is kept, as the server got it.
+                    gstrSelvaLiaUserPasswd = txtpasswd.Text.Trim
                     ' The saved setting is overwritten only when it held the current password, so
                     ' a password that was never saved stays unsaved.
                     If String.Equals(txtCurrPasswd.Text.Trim, mysett.SMSCPassword) Then
-                        mysett.SMSCPassword = txtpasswd.Text
+                        mysett.SMSCPassword = txtpasswd.Text.Trim
                         mysett.Save()
                     End If
                     ShowMessage("Password Changed Successfully")

@@ -313,6 +313,7 @@ Public Class frmComposeExcel
                                 If strMessage.Substring(intIterator + 2, 1) = "#" Then
                                     'management of very very rare condition //E.G.##
                                     Dim tagmatch As UShort
+                                    blnTagChar = False
                                     For tagmatch = 0 To ListBox1.Items.Count - 1
                                         If strMessage.Substring(intIterator + 1, 1) = ListBox1.Items(tagmatch) Then
                                             blnTagChar = True
@@ -364,6 +365,9 @@ Public Class frmComposeExcel
                 'Get the first occurrence of "#"
                 j = strMessage.IndexOf("#", j)
                 If j < 0 Then Exit While
+                ' A '#' among the last two characters cannot start a three-character tag.
+                If j > strMessage.Length - 3 Then Exit While
+                to_continue = False
 
 
                 'Collect the column names used in the msg 
@@ -498,10 +502,13 @@ Public Class frmComposeExcel
                             frmValreRiaAlert.btnOk.Text = "Yes"
                             frmValreRiaAlert.btnOk.DialogResult = Windows.Forms.DialogResult.Yes
                             frmValreRiaAlert.btnCancel.DialogResult = Windows.Forms.DialogResult.No
-                            If frmValreRiaAlert.ShowDialog = Windows.Forms.DialogResult.No Then
-                                'if yes proceeed otherwise exit the function 
+                            ' Only Yes goes on; No and the close box (Cancel) end the send. The prompt
+                            ' is closed either way, so later alerts open with their own captions.
+                            If frmValreRiaAlert.ShowDialog <> Windows.Forms.DialogResult.Yes Then
+                                frmValreRiaAlert.Close()
                                 Exit Function
                             Else
+                                frmValreRiaAlert.Close()
                                 Alertflag = True
                             End If
 
@@ -522,10 +529,13 @@ Public Class frmComposeExcel
                             frmValreRiaAlert.btnOk.Text = "Yes"
                             frmValreRiaAlert.btnOk.DialogResult = Windows.Forms.DialogResult.Yes
                             frmValreRiaAlert.btnCancel.DialogResult = Windows.Forms.DialogResult.No
-                            If frmValreRiaAlert.ShowDialog = Windows.Forms.DialogResult.No Then
-                                'if yes proceeed otherwise exit the function 
+                            ' Only Yes goes on; No and the close box (Cancel) end the send. The prompt
+                            ' is closed either way, so later alerts open with their own captions.
+                            If frmValreRiaAlert.ShowDialog <> Windows.Forms.DialogResult.Yes Then
+                                frmValreRiaAlert.Close()
                                 Exit Function
                             Else
+                                frmValreRiaAlert.Close()
                                 Alertflag = True
                             End If
 
@@ -565,10 +575,23 @@ Public Class frmComposeExcel
                     lngRow += 1
                 End If
             End While
-            ' The Yes/No prompt above relabels the shared alert form's buttons, so this puts the
-            ' captions back for later messages.
+            ' The Yes/No prompt above is closed once answered; this sets the captions that the
+            ' messages below show.
             frmValreRiaAlert.btnCancel.Text = "Cancel"
             frmValreRiaAlert.btnOk.Text = "Ok"
+            ' With Distinct checked, a repeated number is dropped together with its row's cell
+            ' data, so each number keeps the data of its first row.
+            If chk_distinct.Checked Then
+                For q = arrMobileString.Count - 1 To 1 Step -1
+                    If arrMobileString.IndexOf(arrMobileString(q)) < q Then
+                        arrMobileString.RemoveAt(q)
+                        If arrCellVal.Count > q Then
+                            arrCellVal.RemoveAt(q)
+                            arrNewCellVal.RemoveAt(q)
+                        End If
+                    End If
+                Next
+            End If
             If arrCellVal.Count > 0 Then
                 arrCellData = arrCellVal.ToArray(GetType(String))
                 arrNewCellData = arrNewCellVal.ToArray(GetType(String))
@@ -604,8 +627,8 @@ Public Class frmComposeExcel
 
                 Dim mysetting As New My.MySettings
 
-                ' Deduplication is applied only to the number list; colData and strCellDataNew
-                ' keep one entry per processed row.
+                ' Repeated numbers and their rows' cell data were already dropped above, so this
+                ' leaves the list as it is.
                 If chk_distinct.Checked Then
                     Dim getDisNos As New getDistinctNos
                     strNewMobile = getDisNos.DistinctNumbersString(strNewMobile.Trim)

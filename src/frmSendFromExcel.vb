@@ -11,8 +11,16 @@ Public Class frmSendFromExcel
                 If .ShowDialog = Windows.Forms.DialogResult.OK Then
                     str = .FileName
                     ' HDR=YES makes the first sheet row a header, so it never shows as a data row.
-                    ' IMEX=1 reads mixed-type columns as text.
-                    MyConnection = New System.Data.OleDb.OleDbConnection("provider=Microsoft.ACE.OLEDB.12.0; data source='" & (str) & " '; Extended Properties=""Excel 8.0;HDR=YES;IMEX=1;""")
+                    ' IMEX=1 reads mixed-type columns as text. Each file type names its own format;
+                    ' a CSV file is read as a table of its folder.
+                    Dim strSource As String = str
+                    Dim strFormat As String = "Excel 8.0"
+                    If str.ToLower.EndsWith(".xlsx") Then strFormat = "Excel 12.0 Xml"
+                    If str.ToLower.EndsWith(".csv") Then
+                        strSource = IO.Path.GetDirectoryName(str)
+                        strFormat = "text;FMT=Delimited"
+                    End If
+                    MyConnection = New System.Data.OleDb.OleDbConnection("provider=Microsoft.ACE.OLEDB.12.0; data source='" & (strSource) & " '; Extended Properties=""" & strFormat & ";HDR=YES;IMEX=1;""")
                     MyConnection.Open()
                     Dim myschema As DataTable = MyConnection.GetOleDbSchemaTable(Data.OleDb.OleDbSchemaGuid.Tables, Nothing)
                     ' The old sheet list is cleared only when the new file reports at least one
@@ -37,6 +45,9 @@ Public Class frmSendFromExcel
             End With
         Catch ex As Exception
             ShowMessage(ex.ToString)
+        Finally
+            ' The sheet list is read; OK's Fill opens the connection again when it needs it.
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Sub
 

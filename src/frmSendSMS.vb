@@ -51,7 +51,8 @@ Public Class frmSendSMS
                 frmValreRiaAlert.btnOk.Text = "Yes"
                 frmValreRiaAlert.btnOk.DialogResult = System.Windows.Forms.DialogResult.Yes
                 frmValreRiaAlert.btnCancel.DialogResult = System.Windows.Forms.DialogResult.No
-                If frmValreRiaAlert.ShowDialog() = System.Windows.Forms.DialogResult.No Then
+                If frmValreRiaAlert.ShowDialog() <> System.Windows.Forms.DialogResult.Yes Then
+                    frmValreRiaAlert.Close()
                     Exit Sub
                 End If
             ElseIf Len(strMessage) > 460 Then

@@ -12,8 +12,8 @@ Public Class frmsenderid
         ElseIf String.IsNullOrEmpty(txtcdmanum.Text.Trim) Then
             txtcdmanum.Focus()
             ShowMessage("CDMA Number Cannot Be Empty")
-        ElseIf Not IsNumeric(txtcdmanum.Text.Trim) Then
-            ' IsNumeric also accepts signs and decimals, so "-1.5" passes.
+        ElseIf Not System.Text.RegularExpressions.Regex.IsMatch(txtcdmanum.Text.Trim, "^[0-9]+$") Then
+            ' Digits only: signs, decimals and exponents are refused.
             ShowMessage("Sender Number Should Be Numberic For CDMA Mobiles")
             txtcdmanum.Focus()
         ElseIf String.Equals(txtGSMsndname.Text, mysettings.SenderName) And _

@@ -39,7 +39,7 @@ Public Class AccountTests
                    Expect(Of SelvaLia.frmChangePassword)(Sub(f)
                                                              Change(f, "pw" & user, "new1", "new2")
                                                              Change(f, "wrong", "new1", "new1")
-                                                             Change(f, "pw" & user, "new1", "new1")
+                                                             Change(f, "pw" & user, " new1 ", " new1 ")
                                                          End Sub)
                    App.FrmSelvaLia.tlbChangePassword.PerformClick()
                End Sub)

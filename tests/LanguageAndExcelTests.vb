@@ -116,6 +116,23 @@ Public Class LanguageAndExcelTests
     End Sub
 
     <TestMethod()>
+    Public Sub ExcelIgnoreDuplicatesKeepsEachNumbersOwnRowAndATrailingHashIsText()
+        Dim user As String = NewAccount(10)
+        Ui.Run(Sub()
+                   Dim compose = OpenCompose(False, {"9811111111", "Ann", "x"}, {"9811111111", "Bob", "y"}, {"9822222222", "Cy", "z"})
+                   compose.txtmsg.Text = "Hi #B# #"
+                   compose.chk_distinct.Checked = True
+                   compose.optRowRange.Checked = True
+                   compose.txtStartRow.Text = "1"
+                   compose.txtEndRow.Text = "3"
+                   Alert()
+                   compose.send.PerformClick()
+               End Sub)
+        Assert.AreEqual("2 Message(s) Sent Successfully", Alerts(0))
+        CollectionAssert.AreEqual(New String() {"9811111111:Hi Ann #", "9822222222:Hi Cy #"}, Texts(user))
+    End Sub
+
+    <TestMethod()>
     Public Sub ExcelArabicModeSendsHex()
         Dim user As String = NewAccount(10)
         Ui.Run(Sub()

@@ -58,12 +58,15 @@ Public Class MainWindowTests
     End Sub
 
     <TestMethod()>
-    Public Sub LongMessageAnsweredNoSendsNothing()
+    Public Sub LongMessageAnsweredNoOrClosedSendsNothing()
         Dim user As String = NewAccount(10)
         Ui.Run(Sub()
                    Dim main As SelvaLia.FrmSelvaLia = OpenMain()
                    main.txtNumber.Text = "9811111111"
                    main.txtMsg.Text = New String("b"c, 200)
+                   ' The prompt's close box, then its No.
+                   Expect(Of SelvaLia.frmValreRiaAlert)(Sub(f) f.Close())
+                   main.cmdMsgSend.PerformClick()
                    Alert(answerNo:=True)
                    main.cmdMsgSend.PerformClick()
                End Sub)
@@ -78,9 +81,11 @@ Public Class MainWindowTests
         Dim reply As String = New SelvaLia.ClsPostInfo(gstrServerIp, gstrServerPort).PostInfo("SMS_compose_v1.asp",
             "UserName=" & user & "&password=pw" & user & "&MTYPE=OL&To=9833333333&message=" & hex)
         Assert.AreEqual("<SelvaLia>0</SelvaLia>", reply)
+        Gw.SentLog(user).Single.Status = ""
         Ui.Run(Sub()
                    Dim main As SelvaLia.FrmSelvaLia = OpenMain()
                    Assert.AreEqual(1, main.DataGridView1.Rows.Count)
+                   Assert.AreEqual("", main.DataGridView1.Rows(0).Cells(3).Value)
                    Assert.AreEqual(ChrW(&H645) & ChrW(&H631) & ChrW(&H62D) & ChrW(&H628) & ChrW(&H627), main.DataGridView1.Rows(0).Cells(1).Value)
                    main.txtNumber.Text = "9811111111"
                    main.DataGridView1.Rows(0).Cells(2).Selected = True
@@ -88,6 +93,10 @@ Public Class MainWindowTests
                    Dim click As Message = Message.Create(main.DataGridView1.Handle, &H7B, main.DataGridView1.Handle, New IntPtr(-1))
                    GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.DataGridView1, New Object() {click})
                    main.ReSendToolStripMenuItem.PerformClick()
+                   ' Copy on the row's empty status cell copies nothing.
+                   main.DataGridView1.ClearSelection()
+                   main.DataGridView1.Rows(0).Cells(3).Selected = True
+                   main.CopyToolStripMenuItem.PerformClick()
                    main.ContextMenuStrip1.Close()
                    Assert.AreEqual("9811111111,9833333333", main.txtNumber.Text)
                    Assert.AreEqual(main.DataGridView1.Rows(0).Cells(1).Value, main.txtMsg.Text)

@@ -31,6 +31,15 @@ Public Class PhoneBookTests
                    main.ContactsToolStripMenuItem.PerformClick()
                    Expect(Of SelvaLia.Frmtreeview)(Sub(f)
                                                        Assert.AreEqual("Friends", f.treePhoneDisplay.Nodes(0).Text)
+                                                       f.treePhoneDisplay.Nodes(0).Nodes(0).Checked = True
+                                                       f.cmdok.PerformClick()
+                                                   End Sub)
+                   ClickPicture(main.pbPhoneBook)
+                   ' Opened again, the picker shows the first contact checked and the group not;
+                   ' checking the group adds only the other contact.
+                   Expect(Of SelvaLia.Frmtreeview)(Sub(f)
+                                                       Assert.IsTrue(f.treePhoneDisplay.Nodes(0).Nodes(0).Checked)
+                                                       Assert.IsFalse(f.treePhoneDisplay.Nodes(0).Checked)
                                                        f.treePhoneDisplay.Nodes(0).Checked = True
                                                        f.cmdok.PerformClick()
                                                    End Sub)

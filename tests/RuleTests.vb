@@ -20,8 +20,10 @@ Public Class RuleTests
 
     <TestMethod()>
     Public Sub PostReportsMissingPageAndMissingServerAsErrors()
-        NewAccount()
-        StringAssert.StartsWith(New SelvaLia.ClsPostInfo(gstrServerIp, gstrServerPort).PostInfo("nopage.asp", "a=b"), "<ERROR>")
+        Dim user As String = NewAccount()
+        Dim post As New SelvaLia.ClsPostInfo(gstrServerIp, gstrServerPort)
+        StringAssert.StartsWith(post.PostInfo("nopage.asp", "a=b"), "<ERROR>")
+        Assert.AreEqual("<SelvaLia><Login>0</Login></SelvaLia>", post.PostInfo("loginV2.asp", "UserName=" & user & "&password=pw" & user))
         Dim probe As New TcpListener(IPAddress.Loopback, 0)
         probe.Start()
         Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
