@@ -148,6 +148,43 @@ L1:
                 Return "Temporary Problem Encountered"
         End Select
     End Function
+    ''' <summary>
+    ''' Checks a send as the main window does: numbers given and valid, a message, at most 460
+    ''' characters, and Yes to the long-SMS prompt above 160. Shows the refusal and returns False
+    ''' when the send must stop.
+    ''' </summary>
+    Public Function ConfirmSend(ByVal txtNumbers As TextBox, ByVal txtMessage As TextBox) As Boolean
+        Dim strMessage As String = Trim(txtMessage.Text)
+        frmValreRiaAlert.btnCancel.Visible = False
+        If Trim(txtNumbers.Text) = "" Then
+            txtNumbers.Focus()
+            frmValreRiaAlert.rchAlert.Text = "Please enter mobile number(s)"
+        ElseIf MNOSLENGTH(txtNumbers.Text.Trim()) = 1 Then
+            txtNumbers.Focus()
+            frmValreRiaAlert.rchAlert.Text = "Mobile Number Should Not be less than 10 digits"
+        ElseIf MNOSLENGTH(txtNumbers.Text.Trim()) = 2 Then
+            txtNumbers.Focus()
+            frmValreRiaAlert.rchAlert.Text = "Enter Valid Numeric Mobile Number"
+        ElseIf strMessage = "" Then
+            txtMessage.Focus()
+            frmValreRiaAlert.rchAlert.Text = "Please enter message"
+        ElseIf Len(strMessage) > 460 Then
+            frmValreRiaAlert.rchAlert.Text = "SMS Message Contains More Than 460 Characters "
+        ElseIf Len(strMessage) > 160 Then
+            frmValreRiaAlert.rchAlert.Text = "SMS Message Contains More Than 160 Characters , You want to send Long SMS"
+            frmValreRiaAlert.btnCancel.Visible = True
+            frmValreRiaAlert.btnCancel.Text = "No"
+            frmValreRiaAlert.btnOk.Text = "Yes"
+            frmValreRiaAlert.btnOk.DialogResult = System.Windows.Forms.DialogResult.Yes
+            frmValreRiaAlert.btnCancel.DialogResult = System.Windows.Forms.DialogResult.No
+        Else
+            Return True
+        End If
+        ' Only Yes goes on; OK on a refusal, No and the close box stop. The alert is closed
+        ' either way, so the next one opens with its own captions.
+        ConfirmSend = (frmValreRiaAlert.ShowDialog() = System.Windows.Forms.DialogResult.Yes)
+        frmValreRiaAlert.Close()
+    End Function
 #End Region
 
 End Module

@@ -10,57 +10,12 @@ Public Class frmSendSMS
         Dim xmlhttpClass As ClsPostInfo
         Dim strMessage As String
         Dim strParams As String
-        Dim shtPacketLength As Integer
         Dim strResponse1 As String = ""
         strParams = ""
 
         Try
-            If Trim(txtSndNum.Text) = "" Then
-                txtSndNum.Focus()
-                ShowMessage("Please enter mobile number(s)")
-                Exit Sub
-            End If
-
-            shtPacketLength = MNOSLENGTH(txtSndNum.Text.Trim())
-
-            If shtPacketLength <> 0 Then
-                txtSndNum.Focus()
-                If shtPacketLength = 1 Then
-                    frmValreRiaAlert.rchAlert.Text = "Mobile Number Should Not be less than 10 digits"
-                ElseIf shtPacketLength = 2 Then
-                    frmValreRiaAlert.rchAlert.Text = "Enter Valid Numeric Mobile Number"
-                End If
-                frmValreRiaAlert.ShowDialog()
-                frmValreRiaAlert.Close()
-                Exit Sub
-            End If
-
-            If Trim(txtSndmsg.Text) = "" Then
-                txtSndmsg.Focus()
-                ShowMessage("Please enter message")
-                Exit Sub
-            End If
-
+            If Not ConfirmSend(txtSndNum, txtSndmsg) Then Exit Sub
             strMessage = Trim(txtSndmsg.Text.Trim())
-            ' Up to 160 characters sends directly, 161 to 460 asks for confirmation as a long SMS,
-            ' and more than 460 is refused.
-            If Len(strMessage) > 160 And Len(strMessage) <= 460 Then
-                frmValreRiaAlert.rchAlert.Text = "SMS Message Contains More Than 160 Characters , You want to send Long SMS"
-                frmValreRiaAlert.btnCancel.Visible = True
-                frmValreRiaAlert.btnCancel.Text = "No"
-                frmValreRiaAlert.btnOk.Text = "Yes"
-                frmValreRiaAlert.btnOk.DialogResult = System.Windows.Forms.DialogResult.Yes
-                frmValreRiaAlert.btnCancel.DialogResult = System.Windows.Forms.DialogResult.No
-                If frmValreRiaAlert.ShowDialog() <> System.Windows.Forms.DialogResult.Yes Then
-                    frmValreRiaAlert.Close()
-                    Exit Sub
-                End If
-            ElseIf Len(strMessage) > 460 Then
-                ShowMessage("SMS Message Contains More Than 460 Characters ")
-                Exit Sub
-            End If
-            frmValreRiaAlert.btnCancel.Text = "Cancel"
-            frmValreRiaAlert.btnOk.Text = "OK"
 
             Me.Cursor = Cursors.WaitCursor
             strParams = "UserName=" + HttpUtility.UrlEncode(gstrSelvaLiaUserName) + "&password=" + HttpUtility.UrlEncode(gstrSelvaLiaUserPasswd)

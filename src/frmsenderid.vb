@@ -12,7 +12,7 @@ Public Class frmsenderid
         ElseIf String.IsNullOrEmpty(txtcdmanum.Text.Trim) Then
             txtcdmanum.Focus()
             ShowMessage("CDMA Number Cannot Be Empty")
-        ElseIf Not System.Text.RegularExpressions.Regex.IsMatch(txtcdmanum.Text.Trim, "^[0-9]+$") Then
+        ElseIf txtcdmanum.Text.Trim Like "*[!0-9]*" Then
             ' Digits only: signs, decimals and exponents are refused.
             ShowMessage("Sender Number Should Be Numberic For CDMA Mobiles")
             txtcdmanum.Focus()
