@@ -70,13 +70,9 @@ Public Class ClsPostInfo
 
 
     Private Sub postdata()
-        Dim currentregist As String = ""
-        Dim defaultregist As String = ""
         Dim SettingsObj As New My.MySettings()
         Dim proxyaddress As String = ""
         Dim proxyport As String = ""
-        Dim proxypassword As String = ""
-        Dim proxyuser As String = ""
 
         proxyaddress = SettingsObj.ProxyName
         proxyport = SettingsObj.ProxyPort

@@ -50,12 +50,10 @@ Public Class ComposeArabicSMS
 
             ' Only the trimmed message is encoded and sent.
             strmsg = txtSndmsg.Text.Trim
-            Dim strMsgStr As String = strmsg
             strInput = ""
-            'strMype is Static for Arabic SMS
+            'strMtype is Static for Arabic SMS
             strMtype = "OL"
-            Dim tmpInput As String = strMsgStr
-            Dim tmpArray As Char() = tmpInput.ToCharArray
+            Dim tmpArray As Char() = strmsg.ToCharArray
             ' Each UTF-16 code unit becomes exactly four hex digits, so the hex length is always
             ' four times the character count.
             For i = 0 To tmpArray.Length - 1

@@ -190,18 +190,15 @@ Public Class FrmSelvaLia
     ''' Only then does the post happen, with the wait cursor restored in Finally on every path.
     ''' </summary>
     Private Sub cmdMsgSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMsgSend.Click
-        Dim blnRegistered As Boolean = False
-        Dim objmysettings As New My.MySettings
         Dim xmlhttpClass As ClsPostInfo
         Dim strMessage As String
-        Dim strResponse, strParams, strMobileNos As String
+        Dim strParams As String
         Dim shtPacketLength As Integer
         Dim strResponse1 As String = ""
         strParams = ""
 
         Try
             If Trim(txtNumber.Text) = "" Then
-                txtNumber.Text.Trim()
                 txtNumber.Focus()
                 ShowMessage("Please enter mobile number(s)")
                 Exit Sub
@@ -224,14 +221,11 @@ Public Class FrmSelvaLia
             End If
 
             If Trim(txtMsg.Text) = "" Then
-                txtMsg.Text.Trim()
                 txtMsg.Focus()
                 ShowMessage("Please enter message")
                 Exit Sub
             End If
-            strMobileNos = txtNumber.Text.Trim()
-
-            strMessage = Trim(txtMsg.Text.Trim())
+            strMessage = Trim(txtMsg.Text)
             ' Up to 160 characters sends directly, 161 to 460 asks for confirmation as a long SMS,
             ' and more than 460 is refused. Text set from code, as ReSend does, is not held to
             ' txtMsg.MaxLength, so this check still matters.
@@ -364,7 +358,6 @@ L1:
         Finally
             Me.Cursor = Cursors.Default
             xmlhttpClass = Nothing
-            objmysettings = Nothing
         End Try
     End Sub
 
@@ -386,12 +379,10 @@ L1:
         Dim i As Integer
         Dim j As Long
         Dim strdata As String = ""
-        Dim strResponse As String = ""
         Dim strArray(), strArrayrows() As String
-        Dim strParams, strSentData As String
+        Dim strSentData As String
         Dim strMessage As String = ""
         Dim objmysettings As New My.MySettings
-        Dim strMNo As String = ""
         Try
             ' An early value of 1 shows the bar moving before the server replies.
             BackgroundWorker1.ReportProgress(1)
@@ -870,7 +861,6 @@ L1:
             lblcount.SetBounds(488, 122, 23, 14)
 
         Else
-            g = Screen.GetBounds(Me)
             If g.Width = 1024 Then
                 Me.Height = 739
                 Me.Width = 996

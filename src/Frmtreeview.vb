@@ -48,30 +48,30 @@ Public Class Frmtreeview
                         If String.IsNullOrEmpty(ActualMNos) Then
                             ' Index 2 is the number; a name containing ':' or ',' would throw off
                             ' both lists.
-                            data = Split(eItem.Nodes(i).ImageKey.ToString(), ":")
-                            ActualMNos = data(2).ToString()
+                            data = Split(eItem.Nodes(i).ImageKey, ":")
+                            ActualMNos = data(2)
                             FrmSelvaLia.treeviewdata = eItem.Nodes(i).ImageKey
                         Else
-                            data = Split(eItem.Nodes(i).ImageKey.ToString(), ":")
-                            ActualMNos = ActualMNos & "," & data(2).ToString()
+                            data = Split(eItem.Nodes(i).ImageKey, ":")
+                            ActualMNos = ActualMNos & "," & data(2)
                             FrmSelvaLia.treeviewdata = FrmSelvaLia.treeviewdata & "," & eItem.Nodes(i).ImageKey
                         End If
                     ElseIf eItem.Checked = Nothing And blnWasChecked Then
-                        data = Split(eItem.Nodes(i).ImageKey.ToString(), ":")
-                        If ActualMNos.Contains(data(2).ToString()) Then
+                        data = Split(eItem.Nodes(i).ImageKey, ":")
+                        If ActualMNos.Contains(data(2)) Then
                             ' Removing the number with one neighbouring comma keeps the list well
                             ' formed: from "111,222,333" removing 222 leaves "111,333"; 111 has no
                             ' leading comma, so "111," goes, leaving "222,333".
-                            If ActualMNos.Contains("," & data(2).ToString()) Or ActualMNos.Contains(data(2).ToString() & ",") Then
-                                If ActualMNos.Contains("," & data(2).ToString()) Then
-                                    ActualMNos = Replace(ActualMNos, "," & data(2).ToString(), "", 1, 1)
+                            If ActualMNos.Contains("," & data(2)) Or ActualMNos.Contains(data(2) & ",") Then
+                                If ActualMNos.Contains("," & data(2)) Then
+                                    ActualMNos = Replace(ActualMNos, "," & data(2), "", 1, 1)
                                     FrmSelvaLia.treeviewdata = Replace(FrmSelvaLia.treeviewdata, "," & eItem.Nodes(i).ImageKey, "", 1, 1)
-                                ElseIf ActualMNos.Contains(data(2).ToString() & ",") Then
-                                    ActualMNos = Replace(ActualMNos, data(2).ToString() & ",", "", 1, 1)
+                                ElseIf ActualMNos.Contains(data(2) & ",") Then
+                                    ActualMNos = Replace(ActualMNos, data(2) & ",", "", 1, 1)
                                     FrmSelvaLia.treeviewdata = Replace(FrmSelvaLia.treeviewdata, eItem.Nodes(i).ImageKey & ",", "", 1, 1)
                                 End If
                             Else
-                                ActualMNos = Replace(ActualMNos, data(2).ToString(), "", 1, 1)
+                                ActualMNos = Replace(ActualMNos, data(2), "", 1, 1)
                                 FrmSelvaLia.treeviewdata = Replace(FrmSelvaLia.treeviewdata, eItem.Nodes(i).ImageKey, "", 1, -1)
 
                             End If
@@ -105,27 +105,27 @@ Public Class Frmtreeview
             If eItem.Parent IsNot Nothing And isparent = False Then
                 If eItem.Checked Then
                     If String.IsNullOrEmpty(ActualMNos) Then
-                        data = Split(eItem.ImageKey.ToString(), ":")
-                        ActualMNos = data(2).ToString()
+                        data = Split(eItem.ImageKey, ":")
+                        ActualMNos = data(2)
                         FrmSelvaLia.treeviewdata = eItem.ImageKey
                     Else
-                        data = Split(eItem.ImageKey.ToString(), ":")
-                        ActualMNos = ActualMNos & "," & data(2).ToString()
+                        data = Split(eItem.ImageKey, ":")
+                        ActualMNos = ActualMNos & "," & data(2)
                         FrmSelvaLia.treeviewdata = FrmSelvaLia.treeviewdata & "," & eItem.ImageKey
                     End If
                 ElseIf eItem.Checked = Nothing Then
-                    data = Split(eItem.ImageKey.ToString(), ":")
-                    If ActualMNos.Contains(data(2).ToString()) Then
-                        If ActualMNos.Contains("," & data(2).ToString()) Or ActualMNos.Contains(data(2).ToString() & ",") Then
-                            If ActualMNos.Contains("," & data(2).ToString()) Then
-                                ActualMNos = Replace(ActualMNos, "," & data(2).ToString(), "", 1, 1)
+                    data = Split(eItem.ImageKey, ":")
+                    If ActualMNos.Contains(data(2)) Then
+                        If ActualMNos.Contains("," & data(2)) Or ActualMNos.Contains(data(2) & ",") Then
+                            If ActualMNos.Contains("," & data(2)) Then
+                                ActualMNos = Replace(ActualMNos, "," & data(2), "", 1, 1)
                                 FrmSelvaLia.treeviewdata = Replace(FrmSelvaLia.treeviewdata, "," & eItem.ImageKey, "", 1, 1)
-                            ElseIf ActualMNos.Contains(data(2).ToString() & ",") Then
-                                ActualMNos = Replace(ActualMNos, data(2).ToString() & ",", "", 1, 1)
+                            ElseIf ActualMNos.Contains(data(2) & ",") Then
+                                ActualMNos = Replace(ActualMNos, data(2) & ",", "", 1, 1)
                                 FrmSelvaLia.treeviewdata = Replace(FrmSelvaLia.treeviewdata, eItem.ImageKey & ",", "", 1, 1)
                             End If
                         Else
-                            ActualMNos = Replace(ActualMNos, data(2).ToString(), "", 1, 1)
+                            ActualMNos = Replace(ActualMNos, data(2), "", 1, 1)
                             FrmSelvaLia.treeviewdata = Replace(FrmSelvaLia.treeviewdata, eItem.ImageKey, "", 1, -1)
 
                         End If
@@ -196,8 +196,8 @@ Public Class Frmtreeview
             ElseIf gboolSendSMS Then
                 s = frmSendSMS.txtSndNum.Text.Trim
             End If
-            If Not FrmSelvaLia.treeviewdata.ToString = "" Then
-                data = Split(FrmSelvaLia.treeviewdata.ToString, ",")
+            If Not FrmSelvaLia.treeviewdata = "" Then
+                data = Split(FrmSelvaLia.treeviewdata, ",")
             End If
             For Each ChildRow In dsTreeview.Tables("group_mst").Rows
                 ParentNode = New TreeNode
@@ -230,8 +230,8 @@ Public Class Frmtreeview
                     If s.Contains(ParentRow("mobile_number")) Then
                         If data.Length > 0 Then
                             For i As Integer = 0 To data.Length - 1
-                                data1 = Split(data(i).ToString(), ":")
-                                If data1(0).ToString() = ParentRow("group_id") And data1(1).ToString() = ParentRow("name") And data1(2).ToString() = ParentRow("mobile_number") Then
+                                data1 = Split(data(i), ":")
+                                If data1(0) = ParentRow("group_id") And data1(1) = ParentRow("name") And data1(2) = ParentRow("mobile_number") Then
                                     ParentNode.Nodes(ParentNode.Nodes.Count - 1).Checked = True
                                     Exit For
                                 End If

@@ -47,7 +47,7 @@ Module GlobalModule
     ''' otherwise; the first such entry decides.
     ''' </summary>
     Public Function MNOSLENGTH(ByVal strMNOs As String) As Integer
-        Dim RetVal As String = ""
+        Dim RetVal As Integer = 0
         Dim l_i_MNOs As Long
         Dim strArMNOs() As String
         strArMNOs = Split(strMNOs, ",")
@@ -58,14 +58,14 @@ Module GlobalModule
         For l_i_MNOs = 0 To UBound(strArMNOs)
             If Not IsNumeric(strArMNOs(l_i_MNOs)) Then
                 RetVal = 2
-            ElseIf Trim(strArMNOs(l_i_MNOs).Length) < 10 Then
+            ElseIf strArMNOs(l_i_MNOs).Length < 10 Then
                 RetVal = 1
             Else
                 RetVal = 0
             End If
             If RetVal <> 0 Then Exit For
         Next
-        Return CInt(RetVal)
+        Return RetVal
     End Function
     ''' <summary>
     ''' The address is fixed here and not read from settings; the port is the number 80, stored in

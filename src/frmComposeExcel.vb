@@ -54,12 +54,10 @@ Public Class frmComposeExcel
 
     Private Sub GetUserTemplates()
         Dim objPostInfo As ClsPostInfo
-        Dim strPostData As String = ""
         Dim arrData() As String
         Dim i As Integer
         Dim strErrorMessage, strResponse As String
         Dim strPostCommand As String = ""
-        Dim mysetting As New My.MySettings
 
         '-------- TEMPLATE SUPPORT ------------
         '*******************************************************
@@ -241,13 +239,11 @@ Public Class frmComposeExcel
         Dim lngRow As Long
         Dim strNumber As String
         Dim strMessage As String = ""
-        Dim strMobile As String = ""
         Dim strNewMobile As String = ""
         Dim strCellData As String = ""
         Dim arrMessage() As String = {}
         Dim arrMobile() As String = {}
         Dim strCellDataNew As String = ""
-        Dim i_column_count As Integer = 0
         Dim to_continue As Boolean = False
         Dim colData As String = ""
         Dim arrNumber() As Long = {}
@@ -417,29 +413,29 @@ Public Class frmComposeExcel
                             If frmSendFromExcel.rbArabic.Checked = True Then
                                 ' Commas inside a cell value become Chr(127) so they cannot be
                                 ' confused with the field separator added below.
-                                strCellData = Replace(Get_HexaString(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage.GetValue(q).ToString).Value.ToString), ",", Chr(127))
+                                strCellData = Replace(Get_HexaString(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage(q)).Value.ToString), ",", Chr(127))
                                 ' tempdisplaystring is the message with values substituted. It is
                                 ' used only for the length and empty checks below and is not
                                 ' posted.
-                                tempnewstr = arrMessage(q) & "SMSC_CHAR(1)" & Replace(Get_HexaString(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage.GetValue(q).ToString).Value.ToString), ",", Chr(127))
-                                tempdisplaystring = Replace(strMessage, "#" & arrMessage.GetValue(q).ToString & "#", Replace(Get_HexaString(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage.GetValue(q).ToString).Value.ToString), ",", Chr(127)))
+                                tempnewstr = arrMessage(q) & "SMSC_CHAR(1)" & Replace(Get_HexaString(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage(q)).Value.ToString), ",", Chr(127))
+                                tempdisplaystring = Replace(strMessage, "#" & arrMessage(q) & "#", Replace(Get_HexaString(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage(q)).Value.ToString), ",", Chr(127)))
                             Else
-                                strCellData = Replace(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage.GetValue(q).ToString).Value.ToString, ",", Chr(127))
-                                tempnewstr = arrMessage(q) & "SMSC_CHAR(1)" & Replace(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage.GetValue(q).ToString).Value.ToString, ",", Chr(127))
-                                tempdisplaystring = Replace(strMessage, "#" & arrMessage.GetValue(q).ToString & "#", Replace(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage.GetValue(q).ToString).Value.ToString, ",", Chr(127)))
+                                strCellData = Replace(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage(q)).Value.ToString, ",", Chr(127))
+                                tempnewstr = arrMessage(q) & "SMSC_CHAR(1)" & Replace(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage(q)).Value.ToString, ",", Chr(127))
+                                tempdisplaystring = Replace(strMessage, "#" & arrMessage(q) & "#", Replace(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage(q)).Value.ToString, ",", Chr(127)))
                             End If
                         Else
                             If frmSendFromExcel.rbArabic.Checked = True Then
-                                strCellData = strCellData & "," & Replace(Get_HexaString(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage.GetValue(q).ToString).Value.ToString), ",", Chr(127))
+                                strCellData = strCellData & "," & Replace(Get_HexaString(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage(q)).Value.ToString), ",", Chr(127))
 
-                                tempnewstr = tempnewstr & "SMSC_CHAR(2)" & arrMessage(q) & "SMSC_CHAR(1)" & Replace(Get_HexaString(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage.GetValue(q).ToString).Value.ToString), ",", Chr(127))
+                                tempnewstr = tempnewstr & "SMSC_CHAR(2)" & arrMessage(q) & "SMSC_CHAR(1)" & Replace(Get_HexaString(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage(q)).Value.ToString), ",", Chr(127))
 
-                                tempdisplaystring = Replace(tempdisplaystring, "#" & arrMessage.GetValue(q).ToString & "#", Replace(Get_HexaString(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage.GetValue(q).ToString).Value.ToString), ",", Chr(127)))
+                                tempdisplaystring = Replace(tempdisplaystring, "#" & arrMessage(q) & "#", Replace(Get_HexaString(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage(q)).Value.ToString), ",", Chr(127)))
 
                             Else
-                                strCellData = strCellData & "," & Replace(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage.GetValue(q).ToString).Value.ToString, ",", Chr(127))
-                                tempnewstr = tempnewstr & "SMSC_CHAR(2)" & arrMessage(q) & "SMSC_CHAR(1)" & Replace(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage.GetValue(q).ToString).Value.ToString, ",", Chr(127))
-                                tempdisplaystring = Replace(tempdisplaystring, "#" & arrMessage.GetValue(q).ToString & "#", Replace(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage.GetValue(q).ToString).Value.ToString, ",", Chr(127)))
+                                strCellData = strCellData & "," & Replace(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage(q)).Value.ToString, ",", Chr(127))
+                                tempnewstr = tempnewstr & "SMSC_CHAR(2)" & arrMessage(q) & "SMSC_CHAR(1)" & Replace(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage(q)).Value.ToString, ",", Chr(127))
+                                tempdisplaystring = Replace(tempdisplaystring, "#" & arrMessage(q) & "#", Replace(frmSendFromExcel.DataGridView1.Rows(int_start_row - 1).Cells(arrMessage(q)).Value.ToString, ",", Chr(127)))
 
                             End If
                         End If
@@ -448,12 +444,12 @@ Public Class frmComposeExcel
                     ' commas left are the field separators added above. They become Chr(1) so that
                     ' rows can later be joined with commas. For example, values "Ann" and "5,000"
                     ' give "Ann" & Chr(1) & "5" & Chr(127) & "000".
-                    arrCellVal.Add(Replace(strCellData, ",", Chr(1)).ToString)
+                    arrCellVal.Add(Replace(strCellData, ",", Chr(1)))
                     ' This is the named form of the same row. Each field is the column name,
                     ' "SMSC_CHAR(1)" and the value, and fields are joined by "SMSC_CHAR(2)", as in
                     ' "ASMSC_CHAR(1)AnnSMSC_CHAR(2)BSMSC_CHAR(1)5". Rows are joined with
                     ' "SMSC_CHAR(127)" further down.
-                    arrNewCellVal.Add(Replace(tempnewstr, ",", Chr(1)).ToString)
+                    arrNewCellVal.Add(Replace(tempnewstr, ",", Chr(1)))
                 Else
                     tempdisplaystring = strMessage
                 End If
@@ -614,7 +610,6 @@ Public Class frmComposeExcel
             'Calling the Post Script
 
 
-            strCellData = strCellData
             If Trim(strNewMobile) <> "" Then
 
                 ' The body is form-encoded, and Mode stays "X" unless the message was hex-encoded,
@@ -622,8 +617,6 @@ Public Class frmComposeExcel
                 If frmSendFromExcel.rbArabic.Checked = True Then
                     Mode = "OLX"
                 End If
-
-                strNumber = "" : strMobile = ""
 
                 Dim mysetting As New My.MySettings
 
@@ -759,7 +752,6 @@ Public Class frmComposeExcel
         Dim invalid_row As Long = 0
         Try
             Dim arr_Rows() As String = Split(strRows, ",")
-            Dim counter As Long = 0
             For i = 0 To UBound(arr_Rows)
                 ' Searching from index 1 means a leading '-' is never taken as the range
                 ' separator.
@@ -767,7 +759,7 @@ Public Class frmComposeExcel
                     'if row has range like 4-12
                     If CLng(Mid(arr_Rows(i), 1, InStr(1, arr_Rows(i), "-") - 1)) > CLng(Mid(arr_Rows(i), InStr(1, arr_Rows(i), "-") + 1)) Then
                         'Invalid row entered so stop here
-                        ShowMessage("Invalid Row Range: " & arr_Rows(i).ToString)
+                        ShowMessage("Invalid Row Range: " & arr_Rows(i))
                         arr_Invalid_rows.Add(invalid_row)
                         arrNumber = arr_Invalid_rows.ToArray(GetType(Long))
                         Return arrNumber
@@ -884,9 +876,8 @@ Public Class frmComposeExcel
     Private Sub command_Delete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles command_Delete.Click
         Dim objPostInfo As ClsPostInfo
 
-        Dim mysetting As My.MySettings
         Dim strPostCommand As String
-        Dim strCommandExecuted, strResponse As String
+        Dim strResponse As String
         Dim strErrorMessage As String
 
         If Templates.Text = "" Then
@@ -896,10 +887,6 @@ Public Class frmComposeExcel
         End If
 
         If MsgBox("Do You Really Want To Delete '" & Templates.Text & "'", MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "SendSms") = MsgBoxResult.Yes Then
-            strCommandExecuted = ""
-            strPostCommand = ""
-            mysetting = New My.MySettings
-
             strPostCommand = "User=" & HttpUtility.UrlEncode(GlobalModule.gstrSelvaLiaUserName) & "&Ver=" & "1.3" & _
                              "&passwd=" & HttpUtility.UrlEncode(GlobalModule.gstrSelvaLiaUserPasswd) & "&MsgName=" & HttpUtility.UrlEncode(Templates.Text) & "&delete=" & "Y"
 
@@ -937,9 +924,8 @@ Public Class frmComposeExcel
     Private Sub command_Save_Click(ByVal sender As Object, ByVal e As EventArgs) Handles command_Save.Click
         Dim objPostInfo As ClsPostInfo
 
-        Dim strPostCommand, strCommandExecuted As String
+        Dim strPostCommand As String
         Dim strResponse As String
-        Dim mysetting As My.MySettings
 
         If txtmsg.Text = "" Then
             ShowMessage("There is no SMS message found!!!")
@@ -954,10 +940,6 @@ Public Class frmComposeExcel
             Exit Sub
 
         End If
-        strCommandExecuted = ""
-        strPostCommand = ""
-        mysetting = New My.MySettings
-
         strPostCommand = "User=" & HttpUtility.UrlEncode(GlobalModule.gstrSelvaLiaUserName) & "&Ver=" & "1.3" & _
                          "&passwd=" & HttpUtility.UrlEncode(GlobalModule.gstrSelvaLiaUserPasswd) & "&MsgName=" & HttpUtility.UrlEncode(TextBox_save.Text) & "&SaveMsg=" & HttpUtility.UrlEncode(txtmsg.Text)
 

@@ -15,7 +15,7 @@ Public Class frmScheduler
 
         Try
             If Not ConfirmSend(txt_to, txtMessage) Then Exit Sub
-            strMessage = Trim(txtMessage.Text.Trim())
+            strMessage = Trim(txtMessage.Text)
 
             Me.Cursor = Cursors.WaitCursor
             strParams = "UserName=" + HttpUtility.UrlEncode(gstrSelvaLiaUserName) + _

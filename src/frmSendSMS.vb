@@ -15,7 +15,7 @@ Public Class frmSendSMS
 
         Try
             If Not ConfirmSend(txtSndNum, txtSndmsg) Then Exit Sub
-            strMessage = Trim(txtSndmsg.Text.Trim())
+            strMessage = Trim(txtSndmsg.Text)
 
             Me.Cursor = Cursors.WaitCursor
             strParams = "UserName=" + HttpUtility.UrlEncode(gstrSelvaLiaUserName) + "&password=" + HttpUtility.UrlEncode(gstrSelvaLiaUserPasswd)

@@ -3,7 +3,6 @@ Namespace My
 
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
 
-            Dim objsetting As New MySettings
             Application.SplashScreen = SpsSelvaLia
             Application.SplashScreen.Show()
             ' The sleep below blocks the UI thread, so paint the splash now or it shows blank.
@@ -13,7 +12,6 @@ Namespace My
             Application.SplashScreen.Close()
             ' Replaces the main form, so the app exits when the login window closes.
             Application.MainForm = frmLogin
-            objsetting = Nothing
 
         End Sub
 
