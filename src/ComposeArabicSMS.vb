@@ -14,12 +14,12 @@ Public Class ComposeArabicSMS
     End Sub
     Private Sub But_Submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_Submit.Click
         Dim strInput As String
-        Dim inum As Integer
+        Dim intNumberCheck As Integer
         Dim objPostInfo As ClsPostInfo
         Dim strInfo As String = ""
         Dim strHex As String
         Dim strMtype As String
-        Dim objResponse As String
+        Dim strResponse As String
         Dim myApp As My.MySettings = New My.MySettings
         Dim i As Long
         Try
@@ -34,13 +34,13 @@ Public Class ComposeArabicSMS
                 ShowMessage("Please enter the message to be sent")
                 Exit Sub
             End If
-            inum = MNOSLENGTH(txtSndNum.Text.Trim)
+            intNumberCheck = MNOSLENGTH(txtSndNum.Text.Trim)
 
-            If inum <> 0 Then
+            If intNumberCheck <> 0 Then
                 txtSndNum.Focus()
-                If inum = 1 Then
+                If intNumberCheck = 1 Then
                     frmValreRiaAlert.rchAlert.Text = "Mobile Number Should Not be less than 10 digits"
-                ElseIf inum = 2 Then
+                ElseIf intNumberCheck = 2 Then
                     frmValreRiaAlert.rchAlert.Text = "Enter Valid Numeric Mobile Number"
                 End If
                 frmValreRiaAlert.ShowDialog()
@@ -103,44 +103,44 @@ Public Class ComposeArabicSMS
                       "To=" & System.Web.HttpUtility.UrlEncode(txtSndNum.Text.Trim) & "&" & _
                       "message=" & System.Web.HttpUtility.UrlEncode(strInput)
             objPostInfo = New ClsPostInfo(gstrServerIp, gstrServerPort)
-            objResponse = objPostInfo.PostInfo("SMS_Compose_v1.asp", strInfo)
+            strResponse = objPostInfo.PostInfo("SMS_Compose_v1.asp", strInfo)
             ' The first two go to the result Select below, which shows them.
-            Select Case objResponse
+            Select Case strResponse
                 Case "Request Timed Out" ' This string value should be returned by all the web servers if they cant be reached
                 Case "Page Cannot Be Found"
                     GoTo Label
                 Case "Error connecting to Site"
-                    ShowMessage(objResponse)
+                    ShowMessage(strResponse)
                     Exit Sub
                 Case Else
-                    If objResponse.StartsWith("<ERROR>") Then
-                        ShowMessage(objResponse)
+                    If strResponse.StartsWith("<ERROR>") Then
+                        ShowMessage(strResponse)
                         Exit Sub
                     End If
 
                     ' The <ERROR> check above runs on the untrimmed response, so that prefix must
                     ' come first with no leading spaces.
-                    objResponse = objResponse.Trim
-                    If objResponse.StartsWith("You can send SMS") Then
-                        ShowMessage(objResponse)
+                    strResponse = strResponse.Trim
+                    If strResponse.StartsWith("You can send SMS") Then
+                        ShowMessage(strResponse)
                         Exit Sub
-                    ElseIf (objResponse.StartsWith("<SelvaLia>") = False) Or _
-                           (objResponse.EndsWith("</SelvaLia>") = False) Then
+                    ElseIf (strResponse.StartsWith("<SelvaLia>") = False) Or _
+                           (strResponse.EndsWith("</SelvaLia>") = False) Then
                         ShowMessage("Invalid Data Received")
                         Exit Sub
                     Else
                         ' With the wrapper removed, the body is either a <Login> code or a numeric
                         ' send result.
-                        objResponse = objResponse.Replace("<SelvaLia>", "")
-                        objResponse = objResponse.Replace("</SelvaLia>", "")
+                        strResponse = strResponse.Replace("<SelvaLia>", "")
+                        strResponse = strResponse.Replace("</SelvaLia>", "")
                     End If
 
-                    If objResponse.StartsWith("<Login>") Then
-                        objResponse = objResponse.Replace("<Login>", "")
-                        objResponse = objResponse.Replace("</Login>", "")
+                    If strResponse.StartsWith("<Login>") Then
+                        strResponse = strResponse.Replace("<Login>", "")
+                        strResponse = strResponse.Replace("</Login>", "")
                         ' Implicit conversion; a non-numeric body throws and the Catch shows the
                         ' exception text.
-                        Dim errcode As Integer = objResponse
+                        Dim errcode As Integer = strResponse
                         If errcode = 2 Then ' invalid username
                             ShowMessage("Invalid UserName")
                             Exit Sub
@@ -160,13 +160,13 @@ Public Class ComposeArabicSMS
                     Else
                         ' Non-numeric bodies throw here and are reported by the Catch instead of
                         ' reaching the result codes.
-                        objResponse = CInt(objResponse) ' this will distinguish the return response for sms
+                        strResponse = CInt(strResponse) ' this will distinguish the return response for sms
                     End If
             End Select
 Label:
-            Select Case objResponse
+            Select Case strResponse
                 Case "Request Timed Out", "Page Cannot Be Found"
-                    ShowMessage(objResponse)
+                    ShowMessage(strResponse)
                 Case 0
                     ' Counts comma-separated entries, e.g. "a,b,c" has UBound 2, so 3 messages.
                     ShowMessage(UBound(Split(Trim(txtSndNum.Text), ",", , vbBinaryCompare)) + 1 & " Message(s) Sent Successfully")

@@ -190,10 +190,10 @@ Public Class FrmSelvaLia
     ''' Only then does the post happen, with the wait cursor restored in Finally on every path.
     ''' </summary>
     Private Sub cmdMsgSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMsgSend.Click
-        Dim xmlhttpClass As ClsPostInfo
+        Dim objPostInfo As ClsPostInfo
         Dim strMessage As String
         Dim strParams As String
-        Dim shtPacketLength As Integer
+        Dim intNumberCheck As Integer
         Dim strResponse1 As String = ""
         strParams = ""
 
@@ -206,13 +206,13 @@ Public Class FrmSelvaLia
 
             ' A nonzero result from MNOSLENGTH blocks the send. Only 1 (too short) and 2
             ' (non-numeric) have their own texts here.
-            shtPacketLength = MNOSLENGTH(txtNumber.Text.Trim())
+            intNumberCheck = MNOSLENGTH(txtNumber.Text.Trim())
 
-            If shtPacketLength <> 0 Then
+            If intNumberCheck <> 0 Then
                 txtNumber.Focus()
-                If shtPacketLength = 1 Then
+                If intNumberCheck = 1 Then
                     frmValreRiaAlert.rchAlert.Text = "Mobile Number Should Not be less than 10 digits"
-                ElseIf shtPacketLength = 2 Then
+                ElseIf intNumberCheck = 2 Then
                     frmValreRiaAlert.rchAlert.Text = "Enter Valid Numeric Mobile Number"
                 End If
                 frmValreRiaAlert.ShowDialog()
@@ -260,15 +260,15 @@ Public Class FrmSelvaLia
             ' The box is overwritten with the de-duplicated list. That way the "To" field and the
             ' success count both reflect the numbers actually posted.
             If chk_distinct.Checked = True Then
-                Dim validator As New getDistinctNos
-                txtNumber.Text = validator.DistinctNumbersString(txtNumber.Text.Trim())
+                Dim objgetDistinct As New getDistinctNos
+                txtNumber.Text = objgetDistinct.DistinctNumbersString(txtNumber.Text.Trim())
             End If
 
             strParams = strParams + "&To=" + HttpUtility.UrlEncode(txtNumber.Text.Trim()) + _
                                             "&message=" + HttpUtility.UrlEncode(strMessage)
 
-            xmlhttpClass = New ClsPostInfo(gstrServerIp, gstrServerPort)
-            strResponse1 = xmlhttpClass.PostInfo("SMS_compose_v1.asp", strParams)
+            objPostInfo = New ClsPostInfo(gstrServerIp, gstrServerPort)
+            strResponse1 = objPostInfo.PostInfo("SMS_compose_v1.asp", strParams)
             ' These fixed strings are what PostInfo returns on transport failure. The first two
             ' skip response parsing and go straight to the status Select, which shows them.
             Select Case strResponse1
@@ -357,7 +357,7 @@ L1:
 
         Finally
             Me.Cursor = Cursors.Default
-            xmlhttpClass = Nothing
+            objPostInfo = Nothing
         End Try
     End Sub
 
@@ -374,7 +374,7 @@ L1:
     ''' transport-failure replies, "&lt;ERROR&gt;" and "No Records Found" leave dtset untouched.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        Dim [class] As ClsPostInfo = New ClsPostInfo(gstrServerIp, gstrServerPort)
+        Dim objPostInfo As ClsPostInfo = New ClsPostInfo(gstrServerIp, gstrServerPort)
         Dim dtTable As New DataTable("SentSMS")
         Dim i As Integer
         Dim j As Long
@@ -389,7 +389,7 @@ L1:
             strSentData = "username=" + HttpUtility.UrlEncode(gstrSelvaLiaUserName) + _
                                 "&password=" + HttpUtility.UrlEncode(gstrSelvaLiaUserPasswd) + _
                                 "&auth_id=" + HttpUtility.UrlEncode(objmysettings.AuthID)
-            strdata = [class].PostInfo("displayV2.asp", strSentData)
+            strdata = objPostInfo.PostInfo("displayV2.asp", strSentData)
             Select Case strdata
                 Case "Request Timed Out"
                     Exit Sub
@@ -749,8 +749,8 @@ L1:
     ''' between monitors can switch branches on the next Resize.
     ''' </summary>
     Private Sub SetControls()
-        Dim SmallFont9 As Font
         Dim SmallBoldFont9 As Font
+        Dim SmallFont9 As Font
         Dim SmallFont8 As Font
         Dim MedFont As Font
         Dim BigFont As Font
@@ -818,11 +818,11 @@ L1:
             tlbSentSMS.Height = 30
             tlbScheduler.Height = 30
             GroupBox1.SetBounds(161, 4, 629, 139)
-            SmallFont9 = New Font("Verdana", 6.25, FontStyle.Bold, GraphicsUnit.Point)
-            SmallBoldFont9 = New Font("Verdana", 6.25, FontStyle.Regular, GraphicsUnit.Point)
+            SmallBoldFont9 = New Font("Verdana", 6.25, FontStyle.Bold, GraphicsUnit.Point)
+            SmallFont9 = New Font("Verdana", 6.25, FontStyle.Regular, GraphicsUnit.Point)
             SmallFont8 = New Font("Verdana", 7.25, FontStyle.Regular, GraphicsUnit.Point)
-            Label2.Font = SmallFont9
-            Label3.Font = SmallFont9
+            Label2.Font = SmallBoldFont9
+            Label3.Font = SmallBoldFont9
             Label2.SetBounds(8, 30, 16, 13)
             txtNumber.Font = SmallFont8
             txtMsg.Font = SmallFont8
@@ -830,14 +830,14 @@ L1:
             pbPhoneBook.SetBounds(222, 32, 23, 22)
             pbPhoneBook.SizeMode = PictureBoxSizeMode.StretchImage
 
-            btnMnosClear.Font = SmallFont9
-            cmdMsgSend.Font = SmallFont9
-            btnMsgClear.Font = SmallFont9
+            btnMnosClear.Font = SmallBoldFont9
+            cmdMsgSend.Font = SmallBoldFont9
+            btnMsgClear.Font = SmallBoldFont9
             btnMnosClear.SetBounds(222, 100, 54, 20)
             Label3.SetBounds(260, 32, 52, 12)
             txtMsg.SetBounds(315, 32, 195, 88)
             chk_distinct.SetBounds(513, 82, 50, 20)
-            chk_distinct.Font = SmallFont9
+            chk_distinct.Font = SmallBoldFont9
             cmdMsgSend.SetBounds(514, 100, 54, 20)
             btnMsgClear.SetBounds(573, 100, 52, 20)
 
@@ -849,15 +849,15 @@ L1:
             pbSentSMS.SetBounds(581, 491, 203, 14)
             lblCRight.SetBounds(29, 508, 775, 30)
 
-            tlbBalance.Font = SmallBoldFont9
-            tlbChangePassword.Font = SmallBoldFont9
-            tlbContacts.Font = SmallBoldFont9
-            tlbContactUs.Font = SmallBoldFont9
-            tlbExit.Font = SmallBoldFont9
-            tlbProxySetup.Font = SmallBoldFont9
-            tlbsendfromexcel.Font = SmallBoldFont9
-            tlbSendSMS.Font = SmallBoldFont9
-            tlbSentSMS.Font = SmallBoldFont9
+            tlbBalance.Font = SmallFont9
+            tlbChangePassword.Font = SmallFont9
+            tlbContacts.Font = SmallFont9
+            tlbContactUs.Font = SmallFont9
+            tlbExit.Font = SmallFont9
+            tlbProxySetup.Font = SmallFont9
+            tlbsendfromexcel.Font = SmallFont9
+            tlbSendSMS.Font = SmallFont9
+            tlbSentSMS.Font = SmallFont9
             lblcount.SetBounds(488, 122, 23, 14)
 
         Else

@@ -173,9 +173,9 @@ Public Class Frmtreeview
         Dim ParentNode As TreeNode
         Dim ChildNode As TreeNode
         Dim dsTreeview As New DataSet
-        Dim s As String = ""
-        Dim ParentRow As DataRow
+        Dim strNumbers As String = ""
         Dim ChildRow As DataRow
+        Dim ParentRow As DataRow
         Dim data() As String = New String() {}
         Dim data1() As String = New String() {}
         Try
@@ -190,20 +190,20 @@ Public Class Frmtreeview
             ' GetChildRows below depends on this relation name; a schema without these tables or
             ' columns throws and is reported below.
             dsTreeview.Relations.Add("GroupsToMnumbers", dsTreeview.Tables("group_mst").Columns("group_id"), dsTreeview.Tables("group_individuals").Columns("group_id"))
-            ' Only these two callers seed the current numbers; for the others s stays empty.
+            ' Only these two callers seed the current numbers; for the others strNumbers stays empty.
             If gboolMDIForm Then
-                s = FrmSelvaLia.txtNumber.Text.Trim()
+                strNumbers = FrmSelvaLia.txtNumber.Text.Trim()
             ElseIf gboolSendSMS Then
-                s = frmSendSMS.txtSndNum.Text.Trim
+                strNumbers = frmSendSMS.txtSndNum.Text.Trim
             End If
             If Not FrmSelvaLia.treeviewdata = "" Then
                 data = Split(FrmSelvaLia.treeviewdata, ",")
             End If
-            For Each ChildRow In dsTreeview.Tables("group_mst").Rows
+            For Each ParentRow In dsTreeview.Tables("group_mst").Rows
                 ParentNode = New TreeNode
-                ParentNode.Text = ChildRow("group_name")
+                ParentNode.Text = ParentRow("group_name")
                 Me.treePhoneDisplay.Nodes.Add(ParentNode)
-                For Each ParentRow In ChildRow.GetChildRows("GroupsToMnumbers")
+                For Each ChildRow In ParentRow.GetChildRows("GroupsToMnumbers")
                     ' This handler runs on the UI thread, so DoEvents lets the progress dialog
                     ' repaint while rows load.
                     Application.DoEvents()
@@ -214,8 +214,8 @@ Public Class Frmtreeview
                     frmProgress.pbLoading.Value = frmProgress.pbLoading.Value + 1
                     ChildNode = New TreeNode
 
-                    ChildNode.Text = ParentRow("name") & "   " & "--" & "   " & ParentRow("mobile_number")
-                    ParentNode.Nodes.Add(ParentRow("mobile_number").ToString, ChildNode.Text, ParentRow("group_id") & ":" & ParentRow("name") & ":" & ParentRow("mobile_number").ToString)
+                    ChildNode.Text = ChildRow("name") & "   " & "--" & "   " & ChildRow("mobile_number")
+                    ParentNode.Nodes.Add(ChildRow("mobile_number").ToString, ChildNode.Text, ChildRow("group_id") & ":" & ChildRow("name") & ":" & ChildRow("mobile_number").ToString)
                     ' The new contact is unchecked, so a group checked by an earlier contact is
                     ' unchecked again.
                     If ParentNode.Checked Then
@@ -227,11 +227,11 @@ Public Class Frmtreeview
                     ' treeviewdata has this exact group, name and number, so the same number in
                     ' another group stays unchecked. Setting Checked runs AfterCheck, which adds
                     ' to ActualMNos and may check the group.
-                    If s.Contains(ParentRow("mobile_number")) Then
+                    If strNumbers.Contains(ChildRow("mobile_number")) Then
                         If data.Length > 0 Then
                             For i As Integer = 0 To data.Length - 1
                                 data1 = Split(data(i), ":")
-                                If data1(0) = ParentRow("group_id") And data1(1) = ParentRow("name") And data1(2) = ParentRow("mobile_number") Then
+                                If data1(0) = ChildRow("group_id") And data1(1) = ChildRow("name") And data1(2) = ChildRow("mobile_number") Then
                                     ParentNode.Nodes(ParentNode.Nodes.Count - 1).Checked = True
                                     Exit For
                                 End If
@@ -256,8 +256,8 @@ Public Class Frmtreeview
             dsTreeview = Nothing
             ParentNode = Nothing
             ChildNode = Nothing
-            ParentRow = Nothing
             ChildRow = Nothing
+            ParentRow = Nothing
         End Try
 
     End Sub

@@ -52,13 +52,13 @@
     Public Overrides Sub Uninstall(ByVal savedState As System.Collections.IDictionary)
 
         MyBase.Uninstall(savedState)
-        Dim adatabase As New My.MySettings
-        adatabase.InstallId = ""
-        adatabase.AuthID = ""
-        adatabase.SMSCUserName = ""
-        adatabase.SMSCPassword = ""
-        adatabase.Save()
-        adatabase = Nothing
+        Dim mysettings As New My.MySettings
+        mysettings.InstallId = ""
+        mysettings.AuthID = ""
+        mysettings.SMSCUserName = ""
+        mysettings.SMSCPassword = ""
+        mysettings.Save()
+        mysettings = Nothing
 
     End Sub
     Private Sub RankSMSInstaller_AfterInstall(ByVal sender As Object, ByVal e As System.Configuration.Install.InstallEventArgs) Handles Me.AfterInstall
@@ -69,14 +69,14 @@
 
     Private Sub RankSMSInstaller_AfterUninstall(ByVal sender As Object, ByVal e As System.Configuration.Install.InstallEventArgs) Handles Me.AfterUninstall
 
-        Dim adatabase As New My.MySettings
+        Dim mysettings As New My.MySettings
 
-        adatabase.InstallId = ""
-        adatabase.AuthID = ""
-        adatabase.SMSCUserName = ""
-        adatabase.SMSCPassword = ""
-        adatabase.Save()
-        adatabase = Nothing
+        mysettings.InstallId = ""
+        mysettings.AuthID = ""
+        mysettings.SMSCUserName = ""
+        mysettings.SMSCPassword = ""
+        mysettings.Save()
+        mysettings = Nothing
 
     End Sub
 

@@ -237,7 +237,7 @@ Public Class frmComposeExcel
         Dim j As Integer
         Dim q As Integer
         Dim lngRow As Long
-        Dim strNumber As String
+        Dim strResponse As String
         Dim strMessage As String = ""
         Dim strNewMobile As String = ""
         Dim strCellData As String = ""
@@ -623,8 +623,8 @@ Public Class frmComposeExcel
                 ' Repeated numbers and their rows' cell data were already dropped above, so this
                 ' leaves the list as it is.
                 If chk_distinct.Checked Then
-                    Dim getDisNos As New getDistinctNos
-                    strNewMobile = getDisNos.DistinctNumbersString(strNewMobile.Trim)
+                    Dim objgetDistinct As New getDistinctNos
+                    strNewMobile = objgetDistinct.DistinctNumbersString(strNewMobile.Trim)
                 End If
 
                 strCommand = "UserName=" & HttpUtility.UrlEncode(GlobalModule.gstrSelvaLiaUserName) & "&" & _
@@ -632,45 +632,45 @@ Public Class frmComposeExcel
                             & "To=" & HttpUtility.UrlEncode(strNewMobile) & "&celldata=" & HttpUtility.UrlEncode(colData) & "&celldata_new=" & HttpUtility.UrlEncode(strCellDataNew) & "&message=" & HttpUtility.UrlEncode(strMessage) & "&Mode=" & HttpUtility.UrlEncode(Mode)
                 Dim objPostInfo As New ClsPostInfo(GlobalModule.gstrServerIp, GlobalModule.gstrServerPort)
 
-                strNumber = objPostInfo.PostInfo("SMS_ComposeExcel_v1.asp", strCommand)
+                strResponse = objPostInfo.PostInfo("SMS_ComposeExcel_v1.asp", strCommand)
                 ' Case bodies do not fall through in VB. "Request Timed Out" and "Page Cannot Be
                 ' Found" skip parsing, reach the Select below unchanged and end in its Case Else.
-                Select Case strNumber
+                Select Case strResponse
                     Case "Request Timed Out"
                     Case "Page Cannot Be Found"
                     Case "Error connecting to Site"
-                        ShowMessage(strNumber)
+                        ShowMessage(strResponse)
                         Exit Function
                     Case Else
-                        'Using strNumber
+                        'Using strResponse
                         '0=Success 
                         '1=Credits Expired 
                         '2=Credits Insufficient 
                         '3=No Balance
                         'Check for Return Status For The SMS
-                        If strNumber.StartsWith("<ERROR>") Then
-                            ShowMessage(strNumber)
+                        If strResponse.StartsWith("<ERROR>") Then
+                            ShowMessage(strResponse)
                             Exit Function
                         End If
 
-                        strNumber = strNumber.Trim
+                        strResponse = strResponse.Trim
 
                         ' After trimming, the body must both start and end with the root tags, and
                         ' a response missing either is rejected.
-                        If Not strNumber.StartsWith("<SelvaLia>") Or Not strNumber.EndsWith("</SelvaLia>") Then
+                        If Not strResponse.StartsWith("<SelvaLia>") Or Not strResponse.EndsWith("</SelvaLia>") Then
                             ShowMessage("Invalid Data Received")
                             Exit Function
                         End If
 
-                        strNumber = strNumber.Replace("<SelvaLia>", "")
-                        strNumber = strNumber.Replace("</SelvaLia>", "")
+                        strResponse = strResponse.Replace("<SelvaLia>", "")
+                        strResponse = strResponse.Replace("</SelvaLia>", "")
 
                         ' A Login element holds a numeric account error and always ends the send.
                         ' CInt throws on anything non-numeric, and the Catch reports it.
-                        If strNumber.StartsWith("<Login>") Then
-                            strNumber = strNumber.Replace("<Login>", "")
-                            strNumber = strNumber.Replace("</Login>", "")
-                            Select Case CInt(strNumber)
+                        If strResponse.StartsWith("<Login>") Then
+                            strResponse = strResponse.Replace("<Login>", "")
+                            strResponse = strResponse.Replace("</Login>", "")
+                            Select Case CInt(strResponse)
                                 Case 2
                                     ShowMessage("Invalid UserName")
                                     Exit Function
@@ -692,12 +692,12 @@ Public Class frmComposeExcel
                             ' CInt normalises the status so leading zeros don't matter: "002"
                             ' becomes 2, then the string "2" for the Select below. A non-numeric
                             ' body throws and is reported by the Catch.
-                            strNumber = CInt(strNumber)
+                            strResponse = CInt(strResponse)
                         End If
 
                 End Select
 
-                Select Case strNumber
+                Select Case strResponse
                     ' Success exits with SendSMS still False, as set at the top. Only the non-zero
                     ' statuses and the no-number case return True.
                     Case "0"

@@ -7,7 +7,7 @@ Public Class frmScheduler
     End Sub
 
     Private Sub btnSchedule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSchedule.Click
-        Dim xmlhttpClass As ClsPostInfo
+        Dim objPostInfo As ClsPostInfo
         Dim strMessage As String
         Dim strParams As String
         Dim strResponse1 As String = ""
@@ -24,8 +24,8 @@ Public Class frmScheduler
                         "&message=" + HttpUtility.UrlEncode(strMessage) + _
                         "&ScheduleTime=" + HttpUtility.UrlEncode(dtpSchedule.Value.ToString("yyyy-MM-dd HH:mm"))
 
-            xmlhttpClass = New ClsPostInfo(gstrServerIp, gstrServerPort)
-            strResponse1 = xmlhttpClass.PostInfo("SMS_Scheduler.asp", strParams)
+            objPostInfo = New ClsPostInfo(gstrServerIp, gstrServerPort)
+            strResponse1 = objPostInfo.PostInfo("SMS_Scheduler.asp", strParams)
             ShowMessage(SendReplyText(strResponse1, txt_to.Text, "Scheduled"))
 
         Catch ex As Exception
@@ -33,7 +33,7 @@ Public Class frmScheduler
 
         Finally
             Me.Cursor = Cursors.Default
-            xmlhttpClass = Nothing
+            objPostInfo = Nothing
         End Try
     End Sub
 

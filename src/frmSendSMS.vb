@@ -7,7 +7,7 @@ Public Class frmSendSMS
     End Sub
 
     Private Sub But_Submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_Submit.Click
-        Dim xmlhttpClass As ClsPostInfo
+        Dim objPostInfo As ClsPostInfo
         Dim strMessage As String
         Dim strParams As String
         Dim strResponse1 As String = ""
@@ -21,15 +21,15 @@ Public Class frmSendSMS
             strParams = "UserName=" + HttpUtility.UrlEncode(gstrSelvaLiaUserName) + "&password=" + HttpUtility.UrlEncode(gstrSelvaLiaUserPasswd)
 
             If chk_distinct.Checked = True Then
-                Dim validator As New getDistinctNos
-                txtSndNum.Text = validator.DistinctNumbersString(txtSndNum.Text.Trim())
+                Dim objgetDistinct As New getDistinctNos
+                txtSndNum.Text = objgetDistinct.DistinctNumbersString(txtSndNum.Text.Trim())
             End If
 
             strParams = strParams + "&To=" + HttpUtility.UrlEncode(txtSndNum.Text.Trim()) + _
                                             "&message=" + HttpUtility.UrlEncode(strMessage)
 
-            xmlhttpClass = New ClsPostInfo(gstrServerIp, gstrServerPort)
-            strResponse1 = xmlhttpClass.PostInfo("SMS_compose_v1.asp", strParams)
+            objPostInfo = New ClsPostInfo(gstrServerIp, gstrServerPort)
+            strResponse1 = objPostInfo.PostInfo("SMS_compose_v1.asp", strParams)
             ShowMessage(SendReplyText(strResponse1, txtSndNum.Text, "Sent"))
 
         Catch ex As Exception
@@ -37,7 +37,7 @@ Public Class frmSendSMS
 
         Finally
             Me.Cursor = Cursors.Default
-            xmlhttpClass = Nothing
+            objPostInfo = Nothing
         End Try
     End Sub
 

@@ -13,9 +13,9 @@ Public Class RuleTests
 
     <TestMethod()>
     Public Sub DistinctNumbersKeepFirstOccurrenceInOrder()
-        Dim validator As New SelvaLia.getDistinctNos
-        Assert.AreEqual("5,3", validator.DistinctNumbersString("5,3,5"))
-        Assert.AreEqual("1,2", validator.DistinctNumbersString("1,2,"))
+        Dim objgetDistinct As New SelvaLia.getDistinctNos
+        Assert.AreEqual("5,3", objgetDistinct.DistinctNumbersString("5,3,5"))
+        Assert.AreEqual("1,2", objgetDistinct.DistinctNumbersString("1,2,"))
     End Sub
 
     <TestMethod()>
