@@ -207,8 +207,8 @@ Public Class Frmtreeview
                     ' This handler runs on the UI thread, so DoEvents lets the progress dialog
                     ' repaint while rows load.
                     Application.DoEvents()
-                    ' One step per contact, wrapping back to 0 at 10000.
-                    If frmProgress.pbLoading.Value = 10000 Then
+                    ' One step per contact, wrapping back to 0 at the maximum.
+                    If frmProgress.pbLoading.Value = frmProgress.pbLoading.Maximum Then
                         frmProgress.pbLoading.Value = 0
                     End If
                     frmProgress.pbLoading.Value = frmProgress.pbLoading.Value + 1
@@ -240,7 +240,7 @@ Public Class Frmtreeview
                     End If
                 Next
             Next
-            frmProgress.pbLoading.Value = 10000
+            frmProgress.pbLoading.Value = frmProgress.pbLoading.Maximum
         Catch ex As IO.IOException
             MsgBox(ex.Message, MsgBoxStyle.Critical, "SelvaLia")
         Catch ex As Exception
